@@ -12,7 +12,7 @@ using System.Text;
 using System.Windows.Forms;
 
 
-namespace WinForm
+namespace WinForm.GridDate
 {
 	/// <summary>
 	/// The whole value is m_seconds, and equality, ordering and hashing all compare that one field.
