@@ -208,16 +208,6 @@ Public Class DataGridViewPlus
     'Stampa
     <Description("Crea una anteprima di stampa della griglia")> _
     Public Function Print() As Boolean
-        'Reset variabili
-        mCellHeight = 0
-        mTotalWidth = 0
-        mPagesTot = 0
-        mRowsTot = 0
-        mPageNo = 1
-        mRowPos = 0
-        mHeaderHeight = 0
-        mNewPage = True
-
         'Estrai nome colonne
         Dim allFields As New List(Of String)
         allFields.Clear()
@@ -263,12 +253,15 @@ Public Class DataGridViewPlus
         PrintPreview.Width = 840
         PrintPreview.Height = 600
         PrintPreview.PrintPreviewControl.Zoom = 1
-        ' The document is printed only when the preview dialog closes with OK.
+        ' The document is printed only when the preview dialog closes with OK. Mono's preview
+        ' leaves its own controller on the document, so the one it had is put back to print.
+        Dim printController As System.Drawing.Printing.PrintController = mPrintDoc.PrintController
         If PrintPreview.ShowDialog() <> Windows.Forms.DialogResult.OK Then
             Return False
         End If
 
         'Stampa
+        mPrintDoc.PrintController = printController
         mPrintDoc.Print()
 
         Return True
@@ -303,6 +296,17 @@ Public Class DataGridViewPlus
 
     Private Sub mPrintDoc_BeginPrint(ByVal sender As Object, _
         ByVal e As System.Drawing.Printing.PrintEventArgs) Handles mPrintDoc.BeginPrint
+
+        'Reset variabili
+        ' Every print run starts here, the preview's run and the print after it alike.
+        mCellHeight = 0
+        mTotalWidth = 0
+        mPagesTot = 0
+        mRowsTot = 0
+        mPageNo = 1
+        mRowPos = 0
+        mHeaderHeight = 0
+        mNewPage = True
 
         mStrFormat = New StringFormat
         mStrFormat.Alignment = StringAlignment.Near
@@ -366,8 +370,9 @@ Public Class DataGridViewPlus
                     width = column.Width
                 End If
 
-                ' The extra 11 units are padding around the header text.
-                mHeaderHeight = e.Graphics.MeasureString(column.HeaderText, column.InheritedStyle.Font, width).Height + 11
+                ' The extra 11 units are padding around the header text. Mono's column InheritedStyle
+                ' is the column's own style alone, so a missing font or colour is the grid's.
+                mHeaderHeight = e.Graphics.MeasureString(column.HeaderText, If(column.InheritedStyle.Font, DefaultCellStyle.Font), width).Height + 11
                 mColumnLefts.Add(left)
                 mColumnWidths.Add(width)
                 mColumnTypes.Add(column.GetType)
@@ -382,14 +387,16 @@ Public Class DataGridViewPlus
                     i += 1
                     Continue While
                 End If
+                ' ch is the height used on the page being counted, its header row included. A page
+                ' is counted on the first row and wherever the loop below breaks (row past the
+                ' margin), and only rows that will really print are summed, so the count matches.
+                If mPagesTot = 0 OrElse ch + row.Height >= e.MarginBounds.Height Then
+                    mPagesTot += 1
+                    ch = CInt(mHeaderHeight)
+                End If
                 ch += row.Height
                 i += 1
             End While
-
-            ' The divisor equals MarginBounds.Height, the printable height. For example, 2500 of
-            ' printed row height on a 900 high margin gives Ceiling(2.78) = 3 pages. Only rows
-            ' that will really print are summed, so the count matches the loop below.
-            mPagesTot = Math.Ceiling(ch / (e.PageBounds.Height - e.MarginBounds.Top - (e.PageBounds.Height - e.MarginBounds.Bottom)))
         End If
 
         While mRowPos <= Me.Rows.Count - 1
@@ -420,7 +427,7 @@ Public Class DataGridViewPlus
 
                     e.Graphics.FillRectangle(New SolidBrush(Drawing.Color.LightGray), New Rectangle(mColumnLefts(i), top, mColumnWidths(i), mHeaderHeight))
                     e.Graphics.DrawRectangle(Pens.Black, New Rectangle(mColumnLefts(i), top, mColumnWidths(i), mHeaderHeight))
-                    e.Graphics.DrawString(column.HeaderText, column.InheritedStyle.Font, New SolidBrush(column.InheritedStyle.ForeColor), New RectangleF(mColumnLefts(i), top, mColumnWidths(i), mHeaderHeight), mStrFormat)
+                    e.Graphics.DrawString(column.HeaderText, If(column.InheritedStyle.Font, DefaultCellStyle.Font), New SolidBrush(If(column.InheritedStyle.ForeColor.IsEmpty, DefaultCellStyle.ForeColor, column.InheritedStyle.ForeColor)), New RectangleF(mColumnLefts(i), top, mColumnWidths(i), mHeaderHeight), mStrFormat)
                     i += 1
                 Next
                 top += CInt(mHeaderHeight)
@@ -807,6 +814,8 @@ Public Class DataGridViewPlus
         If mConfirmOnDelete AndAlso e.KeyCode = Keys.Delete AndAlso AllowUserToDeleteRows AndAlso SelectedRows.Count > 0 Then
             If MessageBox.Show(My.Resources.Messages.ConfirmDelete, FindForm.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.No Then
                 e.SuppressKeyPress = True
+                ' Mono's grid deletes even a handled key, so its handler is not called at all.
+                Return
             End If
         End If
 
@@ -944,7 +953,7 @@ Public Class DataGridViewPlus
         If mSortCustom AndAlso Not IsNothing(BindingSrc) AndAlso Columns(e.ColumnIndex).DataPropertyName <> "" AndAlso Columns(e.ColumnIndex).SortMode <> DataGridViewColumnSortMode.NotSortable Then
             'Gestione perzonalizzata sort
             Columns(e.ColumnIndex).SortMode = DataGridViewColumnSortMode.Programmatic
-            Dim sortDef() As String = BindingSrc.Sort.Split(",")
+            Dim sortDef() As String = If(BindingSrc.Sort, "").Split(",")
             Dim newSort As String = ""
 
             If BindingSrc.Sort = "" Then
