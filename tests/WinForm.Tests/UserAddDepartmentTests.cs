@@ -21,5 +21,19 @@ namespace WinForm.Tests {
         Assert.Equal(1, ok);
       }
     }
+
+    [Fact]
+    public void ThaiLabelsOnLoadAndNumberBoxesTakeDigitsAndCommas()
+    {
+      var panel = new UserAddDepartment();
+      using (Form form = PanelHost.Show(panel)) {
+        Assert.Equal("หน่วยงาน", PanelHost.Get<Label>(panel, "m_LabelDepartment").Text);
+        var number = PanelHost.Get<TextBox>(panel, "m_TextNumber");
+        Assert.True(PanelHost.Types(number, '3'));
+        Assert.True(PanelHost.Types(number, ','));
+        Assert.False(PanelHost.Types(number, '.'));
+        Assert.False(PanelHost.Types(PanelHost.Get<TextBox>(panel, "m_TextLevel"), 'q'));
+      }
+    }
   }
 }
