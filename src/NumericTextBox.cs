@@ -59,9 +59,10 @@ namespace WinForm
         protected override void OnKeyPress(KeyPressEventArgs e)
         {
             base.OnKeyPress(e);
-            // Only digits and Backspace (8) are typed; AllowSpace is not consulted here.
+            // Only digits and Backspace (8) are typed, and a space when AllowSpace is set.
             if (char.IsDigit(e.KeyChar)) return;
             if (e.KeyChar == 8) return;
+            if (AllowSpace && e.KeyChar == ' ') return;
             e.Handled = true;
         }
         /// <summary>

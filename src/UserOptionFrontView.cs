@@ -138,23 +138,24 @@ namespace WinForm {
         }
 
         /// <summary>
-        /// Masking with 0x00F keeps only the four flag bits before the new bit is added. For
-        /// example, 0x12 on an Arrange click becomes (0x12 &amp; 0xF) | 1 = 3.
+        /// Masking with 0x00F keeps only the four flag bits, then the box's bit is set when the
+        /// click ticked it and cleared when it unticked it. For example, 0x12 on an Arrange click
+        /// that ticks it becomes (0x12 &amp; 0xF) | 1 = 3.
         /// </summary>
         private void SearchArrange_Clicked(object sender, EventArgs e) {
-            m_ModeSEARCH = (m_ModeSEARCH & 0x00F) | 1;
+            m_ModeSEARCH = (m_ModeSEARCH & 0x00F & ~1) | (m_CheckArrange.Checked ? 1 : 0);
         }
 
         private void SearchDepart_Clicked(object sender, EventArgs e) {
-            m_ModeSEARCH = (m_ModeSEARCH & 0x00F) | 2;
+            m_ModeSEARCH = (m_ModeSEARCH & 0x00F & ~2) | (m_CheckDepart.Checked ? 2 : 0);
         }
 
         private void SearchParent_Clicked(object sender, EventArgs e) {
-            m_ModeSEARCH = (m_ModeSEARCH & 0x00F) | 4;
+            m_ModeSEARCH = (m_ModeSEARCH & 0x00F & ~4) | (m_CheckParent.Checked ? 4 : 0);
         }
 
         private void SearchMember_Clicked(object sender, EventArgs e) {
-            m_ModeSEARCH = (m_ModeSEARCH & 0x00F) | 8;
+            m_ModeSEARCH = (m_ModeSEARCH & 0x00F & ~8) | (m_CheckMember.Checked ? 8 : 0);
         }
 
         /// <summary>
