@@ -1,7 +1,8 @@
 /*
  * Stands in for the mshtml interop types (Microsoft.mshtml) that the IE browser controls use:
- * only the members DOMEvent, DOMEventHandler and RestrictiveWebBrowser call. Under Windows the
- * browser's DomDocument and event objects implement them; elsewhere a caller can.
+ * only the members DOMEvent, DOMEventHandler and RestrictiveWebBrowser call. They are plain
+ * interfaces, not COM imports: on Windows, with IE's documents, the real interop assembly takes
+ * their place.
  */
 namespace mshtml
 {
