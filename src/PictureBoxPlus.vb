@@ -380,9 +380,35 @@ Public Class PictureBoxPlus
         mZoomFactor = 1.0
 
     End Sub
+    <Description("Carica l'immagine")> Public Sub LoadImage(ByVal fileName As String)
+
+        ' Only sets the image; the caller then calls DrawImage, as after a zoom or scroll.
+        ClearImage()
+
+        Dim fileInfo As New IO.FileInfo(fileName)
+        If fileInfo.Extension.ToLower = ".ecw" Then
+            Me.AxNCSRendererImage.Open(fileName, False)
+            mEcwOpen = True
+            ReDim mBands(Me.AxNCSRendererImage.NumberOfBands - 1)
+            For i As Integer = 0 To Me.AxNCSRendererImage.NumberOfBands - 1
+                mBands(i) = i
+            Next
+            mImageSize = New Size(Me.AxNCSRendererImage.ImageWidth, Me.AxNCSRendererImage.ImageHeight)
+        Else
+            ' As in ImgFreeimage, the format is taken from the file name.
+            mImage = FreeImage.Load(FreeImage.GetFIFFromFilename(fileName), fileName, FREE_IMAGE_LOAD_FLAGS.DEFAULT)
+            mBits = FreeImage.GetBits(mImage)
+            mInfo = FreeImage.GetInfo(mImage)
+            mImageSize = New Size(FreeImage.GetWidth(mImage), FreeImage.GetHeight(mImage))
+        End If
+
+        mImageFileName = fileName
+        mExtension = fileInfo.Extension
+
+    End Sub
     <Description("Restituisce una porzione dell'immagine caricata")> Public Function GetFreeImage(ByVal x As Integer, ByVal y As Integer, ByVal width As Integer, ByVal height As Integer) As ImgFreeimage
 
-        If IsNothing(mImageFileName) Then
+        If String.IsNullOrEmpty(mImageFileName) Then
             Throw New Exception(My.Resources.Messages.NoImageLoaded)
         End If
 
@@ -425,7 +451,7 @@ Public Class PictureBoxPlus
 
         Else
 
-            If IsNothing(mImage) Then
+            If mImage.IsNull Then
                 Throw New Exception(My.Resources.Messages.NoImageLoaded)
             End If
 
@@ -515,7 +541,7 @@ Public Class PictureBoxPlus
 
         ' The placeholder text is painted and Update forces it on screen before DrawThumbnail
         ' starts the slower rescale or ECW read.
-        If Not IsNothing(mImage) Or mEcwOpen Then
+        If Not mImage.IsNull Or mEcwOpen Then
             mBufferedGraphicsThumbnail.Graphics.Clear(Color.White)
             mBufferedGraphicsThumbnail.Graphics.DrawString(My.Resources.Messages.CreatingThumbnail, fonPending, bruPending, 10, 10)
             Me.frmPictureBoxPlusThumbnail.picThumbnail.Invalidate()
@@ -569,6 +595,15 @@ Public Class PictureBoxPlus
     ' METODI PRIVATI
     '
 
+    Private Sub PictureBoxPlus_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ' The mouse position in image pixels, which DrawLens centres the lens on.
+        mCurrentMouse = New Point( _
+            CType((e.X + mScrollPosition.X) / mZoomFactor, Integer), _
+            CType((e.Y + mScrollPosition.Y) / mZoomFactor, Integer))
+        If IsOpenLens() Then
+            Call DrawLens()
+        End If
+    End Sub
     Private Sub PictureBoxPlus_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         CreateBufferedGraphicsImage()
     End Sub
