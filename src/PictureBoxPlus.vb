@@ -267,7 +267,7 @@ Public Class PictureBoxPlus
     End Sub
     <Description("Disegna l'immagine")> Public Sub DrawImage()
 
-        If IsNothing(mImageFileName) Then Exit Sub
+        If String.IsNullOrEmpty(mImageFileName) Then Exit Sub
 
         If IsEcwImage() Then
 
@@ -749,7 +749,7 @@ Public Class PictureBoxPlus
             Me.AxNCSRendererImage.DrawImage(pointer.ToInt32, 0, 0, Me.frmPictureBoxPlusLens.picLens.Size.Width, Me.frmPictureBoxPlusLens.picLens.Size.Height, Me.mLensWorldTLX, Me.mLensWorldTLY, Me.mLensWorldBRX, Me.mLensWorldBRY)
             mBufferedGraphicsLens.Graphics.ReleaseHdc(pointer)
         Else
-            If Not IsNothing(mImage) Then
+            If Not mImage.IsNull Then
                 Dim pointerD As IntPtr = mBufferedGraphicsLens.Graphics.GetHdc()
                 Dim iSetStretchBltModeResult As Integer = SetStretchBltMode(pointerD, HALFTONE) ' nuovo
                 ' The lens copies a cLensPixels square centred on mCurrentMouse, read as image
@@ -800,14 +800,16 @@ Public Class PictureBoxPlus
     Private Sub frmPictureBoxPlusThumbnail_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles frmPictureBoxPlusThumbnail.Load
         Me.frmPictureBoxPlusThumbnail.LoadLayout("")
         ' Height is set so the window keeps the image aspect ratio, plus the caption. Example: a
-        ' 2000×1000 image with a 300 px wide window gives 150 + 22 = 172. ImageSize.Width must be
-        ' nonzero, because Infinity or NaN from the Double division makes the Integer conversion
-        ' throw.
-        Me.frmPictureBoxPlusThumbnail.Size = New Size( _
-            Me.frmPictureBoxPlusThumbnail.Size.Width, _
-            CType(CType(Me.ImageSize.Height * Me.frmPictureBoxPlusThumbnail.Size.Width, Double) / CType(Me.ImageSize.Width, Double), Integer) + _
-            cThumbCaptionHeight _
-            )
+        ' 2000×1000 image with a 300 px wide window gives 150 + 22 = 172. With no image the window
+        ' keeps its size, because Infinity or NaN from the Double division would make the Integer
+        ' conversion throw.
+        If Me.ImageSize.Width > 0 Then
+            Me.frmPictureBoxPlusThumbnail.Size = New Size( _
+                Me.frmPictureBoxPlusThumbnail.Size.Width, _
+                CType(CType(Me.ImageSize.Height * Me.frmPictureBoxPlusThumbnail.Size.Width, Double) / CType(Me.ImageSize.Width, Double), Integer) + _
+                cThumbCaptionHeight _
+                )
+        End If
         mBufferedGraphicsContextThumbnail = BufferedGraphicsManager.Current
         Call CreateBufferedGraphicsThumbnail()
 
