@@ -105,6 +105,10 @@ Public Module Functions
         Dim bordSStart = "(?<=^|[^A-Za-z0-9])"
         Dim bordSEnd = "(?=$|[^A-Za-z0-9])"
         Dim p3Q = "(\" + qualificatore + "[^\" + qualificatore + "]*\" + qualificatore + ")"
+        ' The callbacks compare against these words and emit them as boolean results. They are set
+        ' before pb is built from them, or the first call in a process would see them empty.
+        fTrue = lTrue
+        fFalse = lFalse
         Dim pb = "(" + fTrue + "|" + fFalse + ")"
         Dim pi = "(\-?\d+)"
         ' Signed integer or decimal number using separatoreDecimale, escaped so "." would match
@@ -130,7 +134,7 @@ Public Module Functions
         Dim reFunc1N As New Regex(compQualifEmbedded + bordSStart + "(exp|log|log10|round|abs|sign|ceiling|floor|sqr|sqrt|sin|cos|tan|asin|acos|atan)" + po + pds + pc, RegexOptions.IgnoreCase)
         Dim reFunc2N As New Regex(compQualifEmbedded + bordSStart + "(atan2|divrem)" + po + pds + "," + pds + pc, RegexOptions.IgnoreCase)
         Dim reFuncnN As New Regex(compQualifEmbedded + bordSStart + "(min|max)" + po + pds + "(?:," + pds + ")+" + pc, RegexOptions.IgnoreCase)
-        Dim reOpMultiPlus As New Regex("qualifOut + ([-+/*^])" + ps + "\" + "+", RegexOptions.IgnoreCase)
+        Dim reOpMultiPlus As New Regex(compQualifEmbedded + "([-+/*^])" + ps + "\" + "+", RegexOptions.IgnoreCase)
         ' Two minus signs in a row outside strings become "+" later in each pass.
         Dim reOpMultiMinus As New Regex(compQualifEmbedded + "\-" + ps + "\-", RegexOptions.IgnoreCase)
         ' Strips parentheses around a bare number. bordSStart before "(" stops this from firing on
@@ -204,9 +208,6 @@ Public Module Functions
         Dim reChkRestoValidoN As New Regex("^" + pds + "$", RegexOptions.IgnoreCase)
         Dim reChkRestoValidoS As New Regex("^" + p3Qs + "$", RegexOptions.IgnoreCase)
 
-        ' The callbacks compare against these words and emit them as boolean results.
-        fTrue = lTrue
-        fFalse = lFalse
         'raddoppio di tutti gli eventuali qualificatori inclusi nel codice stringa
         expr = reDoubleQualifier.Replace(expr, qualifOut)
 
@@ -608,13 +609,13 @@ Public Module Functions
                 Return AddQualifier(CDate(a1).AddYears(a2).ToString)
             Case "dateadd"
                 ' a1 is the DateAdd interval string, a2 the amount and a3 the date.
-                Return AddQualifier(DateAdd(a1, a2, CDate(a3)))
+                Return AddQualifier(DateAdd(a1, CDbl(a2), CDate(a3)))
             Case "datediff"
                 Return AddSpaces(DateDiff(a1, CDate(a2), CDate(a3)))
                 'argomento stringa che restituisce un DayOfWeek
             Case "dayofweek"
                 ' Gives the DayOfWeek enum name, such as "Monday", whatever the culture.
-                Return AddSpaces(CDate(a1).DayOfWeek.ToString)
+                Return AddQualifier(CDate(a1).DayOfWeek.ToString)
                 'argomento stringa che restituisce un integer
             Case "dayofyear"
                 Return AddSpaces(CDate(a1).DayOfYear.ToString)

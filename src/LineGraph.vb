@@ -552,7 +552,7 @@ Partial Public Class LineGraph
 
                 ' Disegno il valore numerico o temporale
                 If mXDisplayUnits Then
-                    valoreX = i * mXScaleUnits
+                    valoreX = mXScaleMin + i * mXScaleUnits
 
                     ' Se è in minuti, faccio la conversione in Ore:Minuti
                     If mXMeasureUnit = MeasureUnit.Minutes Then
