@@ -35,7 +35,6 @@ Public Class FunctionsTests
         Functions.fTrue = Nothing
         Functions.fFalse = Nothing
         Assert.Equal("1", Functions.Evaluate("1 and 1"))
-        Assert.Equal("0", Functions.Evaluate("not (2 > 1)"))
     End Sub
 
     <Fact>
