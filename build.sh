@@ -7,6 +7,8 @@ export MONO_IOMAP=all
 for p in tests/WinForm.Tests/WinForm.Tests.csproj tests/App.Tests/App.Tests.vbproj example/Example.csproj; do
   dotnet build "$p" -nologo -v q
 done
+# Mono's file dialog hangs when the folder it saved as last used is gone: start it afresh.
+rm -f "$HOME/.mono/mwf_config"
 runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 xvfb-run -a mono "$runner" tests/WinForm.Tests/bin/WinForm.Tests/WinForm.Tests.dll \
   tests/App.Tests/bin/App.Tests/App.Tests.dll -parallel none -noshadow 2>&1 | tee tests/results.txt

@@ -208,4 +208,24 @@ Public Class DataGridViewPlusTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub ShiftF2EditsTheTextCellInFrmEdit()
+        mGrid.CurrentCell = mGrid.Rows(1).Cells("Name")
+        Dim shown As String = ""
+        OnDialog(Of frmEdit)(Sub(f)
+                                 shown = f.Text & ": " & f.txtTesto.Text
+                                 f.txtTesto.Text = "mela verde"
+                                 f.mnuSalva.PerformClick()
+                             End Sub)
+        Try
+            Raise("OnKeyDown", New KeyEventArgs(Keys.Shift Or Keys.F2))
+        Finally
+            ' The editor keeps its font and place in these files on closing.
+            File.Delete(Application.LocalUserAppDataPath & "\frmEdit_Settings.xml")
+            File.Delete(Application.LocalUserAppDataPath & "\frmEdit_Layout.xml")
+        End Try
+        Assert.Equal("Nome: mela", shown)
+        Assert.Equal("mela verde", mGrid.CurrentCell.Value)
+    End Sub
+
 End Class
