@@ -162,6 +162,10 @@ Public Class DataGridViewPlusTests
         For Each info As PreviewPageInfo In pages
             Assert.Equal(Color.LightGray.ToArgb, CType(info.Image, Bitmap).GetPixel(page.Margins.Left + 5, page.Margins.Top + 5).ToArgb)
         Next
+        ' Mono's preview leaves its hidden printing-status window among the open forms.
+        For Each leftover As Form In Application.OpenForms.OfType(Of Form).Where(Function(f) Not f.Visible).ToList()
+            leftover.Dispose()
+        Next
     End Sub
 
     Private Function ExportTo(ByVal format As String) As String
