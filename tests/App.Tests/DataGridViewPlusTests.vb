@@ -143,6 +143,12 @@ Public Class DataGridViewPlusTests
         Next
         Dim printed As New PreviewPrintController
         Dim runs As Integer = 0
+        ' The preview is answered once it has run the document: an earlier answer is lost.
+        Dim answerPreview As Action(Of PrintPreviewDialog) = Nothing
+        answerPreview = Sub(preview)
+                            If runs = 0 Then OnDialog(answerPreview) : Return
+                            preview.DialogResult = DialogResult.OK
+                        End Sub
         OnDialog(Of frmGridPrintOptions)(Sub(options)
                      ' The print goes to printed; the preview runs the document with its own controller.
                      options.PrintDoc.PrintController = printed
@@ -150,7 +156,7 @@ Public Class DataGridViewPlusTests
                      Dim fields = Find(Of CheckedListBox)(options, "chkFields")
                      fields.SetItemChecked(fields.Items.IndexOf("Quantità"), False)
                      Find(Of Button)(options, "btnOK").PerformClick()
-                     OnDialog(Of PrintPreviewDialog)(Sub(preview) preview.DialogResult = DialogResult.OK)
+                     OnDialog(answerPreview)
                  End Sub)
 
         Assert.True(mGrid.Print())
