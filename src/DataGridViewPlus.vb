@@ -809,12 +809,12 @@ Public Class DataGridViewPlus
     'Start Kb Delete Key event
     '--------------------------
     Protected Overrides Sub OnKeyDown(ByVal e As System.Windows.Forms.KeyEventArgs)
-        ' This applies only when whole rows are selected. Answering No suppresses the key so the
-        ' base grid does not delete. The default button is No.
+        ' This applies only when whole rows are selected. Answering No suppresses the key and skips
+        ' the base grid's handler, which under Mono deletes even a handled key. The default button
+        ' is No.
         If mConfirmOnDelete AndAlso e.KeyCode = Keys.Delete AndAlso AllowUserToDeleteRows AndAlso SelectedRows.Count > 0 Then
             If MessageBox.Show(My.Resources.Messages.ConfirmDelete, FindForm.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.No Then
                 e.SuppressKeyPress = True
-                ' Mono's grid deletes even a handled key, so its handler is not called at all.
                 Return
             End If
         End If

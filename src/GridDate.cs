@@ -213,7 +213,7 @@ namespace WinForm.GridDate
 			y = yy - 1;
 			nn += 366 + y * DAYS_PER_YEARS + y / 4 - y / 100 + y / 400;
 			nn += dd;
-			// For example, 2000-01-01 00:00:00 has nn = 0 + 5*146097 + 1 = 730486, giving
+			// For example, 2000-01-01 00:00:00 has nn = 0 + 366 + 1999*365 + (499 - 19 + 4) + 1 = 730486, giving
 			// 730486*86400 = 63113990400 seconds before TimeZone is subtracted.
 			m_seconds = TimeFomula( nn + dayadd, HH, MM, SS ) - TimeZone;
 		}

@@ -1,8 +1,8 @@
 /*
  * Stands in for the mshtml interop types (Microsoft.mshtml) that the IE browser controls use:
  * only the members DOMEvent, DOMEventHandler and RestrictiveWebBrowser call. They are plain
- * interfaces, not COM imports: on Windows, with IE's documents, the real interop assembly takes
- * their place.
+ * interfaces, not COM imports: on Windows, with IE's documents, the build must reference the real
+ * interop assembly (Microsoft.mshtml) instead of this file.
  */
 namespace mshtml
 {

@@ -53,8 +53,9 @@ Public Class ToolStripPlusTests
         ' Drives the modal dialog: c up to the top, b out, a separator after c, then OK.
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
+                               Dim dlg = Application.OpenForms.OfType(Of frmToolStripCustomize).SingleOrDefault(Function(f) f.Visible)
+                               If dlg Is Nothing Then Return
                                t.Stop()
-                               Dim dlg = Application.OpenForms.OfType(Of frmToolStripCustomize).Single
                                dlg.lstCurrentItems.Items("c").Selected = True
                                dlg.btnMoveUp.PerformClick()
                                dlg.btnMoveUp.PerformClick()

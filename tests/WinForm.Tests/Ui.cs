@@ -15,7 +15,7 @@ namespace WinForm.Tests {
     {
       using (var timer = new Timer { Interval = 100 }) {
         timer.Tick += (s, e) => {
-          var dialog = Application.OpenForms.Cast<Form>().FirstOrDefault(f => f.Modal);
+          var dialog = Application.OpenForms.Cast<Form>().FirstOrDefault(f => f.Modal && f.Visible);
           if (dialog == null) return;
           timer.Stop();
           answer(dialog);
@@ -37,12 +37,6 @@ namespace WinForm.Tests {
         if (child is T) yield return (T)child;
         foreach (var inner in All<T>(child)) yield return inner;
       }
-    }
-
-    /// <summary>Clicks a check box or radio button, which have no PerformClick.</summary>
-    public static void Click(Control control)
-    {
-      typeof(Control).GetMethod("OnClick", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(control, new object[] { EventArgs.Empty });
     }
 
     /// <summary>Types the keys into the control as WM_CHAR messages, the way keyboard input arrives.</summary>

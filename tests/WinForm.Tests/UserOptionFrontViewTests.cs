@@ -14,11 +14,11 @@ namespace WinForm.Tests {
         Assert.True(((CheckBox)panel.Controls.Find("m_CheckParent", true)[0]).Checked);
         Assert.True(((RadioButton)panel.Controls.Find("m_RadioExtension", true)[0]).Checked);
         Assert.Equal("ตกลง", panel.Controls.Find("m_ButtonOK", true)[0].Text);
-        Ui.Click(panel.Controls.Find("m_CheckDepart", true)[0]);    // ticks Depart
+        PanelHost.Click(panel.Controls.Find("m_CheckDepart", true)[0]);    // ticks Depart
         Assert.Equal(7, panel.ModeSEARCH);
-        Ui.Click(panel.Controls.Find("m_CheckArrange", true)[0]);   // unticks Arrange
+        PanelHost.Click(panel.Controls.Find("m_CheckArrange", true)[0]);   // unticks Arrange
         Assert.Equal(6, panel.ModeSEARCH);
-        Ui.Click(panel.Controls.Find("m_RadioNumber", true)[0]);
+        PanelHost.Click(panel.Controls.Find("m_RadioNumber", true)[0]);
         Assert.Equal(1, panel.ModeOPTION);
         int ok = 0;
         panel.OnEventOK += (s, e) => ok++;
