@@ -33,6 +33,66 @@ Public Class PictureBoxPlusTests
         End Using
     End Sub
 
+    ' The view shows the quadrants where they are in the image: whole at zoom 1, and at zoom 2
+    ' scrolled by (20, 10) zoomed pixels, image pixels 10..30 by 5..20 over the 40×30 control.
+    <Fact>
+    Public Sub DrawImageShowsTheImageAtZoomAndScroll()
+        Using pb As New PictureBoxPlus()
+            pb.Size = New Size(40, 30)
+            pb.LoadImage(MakePng())
+            pb.DrawImage()
+            AssertQuadrants(pb.GetImage(), New Point(10, 7), New Point(30, 22))
+            pb.ZoomFactor = 2
+            pb.ScrollPosition = New Point(20, 10)
+            pb.DrawImage()
+            AssertQuadrants(pb.GetImage(), New Point(5, 5), New Point(35, 25))
+        End Using
+    End Sub
+
+    ' The lens stretches the 10×10 image pixels around the mouse over its box; the thumbnail is the
+    ' whole image scaled to its box.
+    <Fact>
+    Public Sub LensAndThumbnailShowTheImage()
+        Using form As New Form(), pb As New PictureBoxPlus()
+            pb.Size = New Size(40, 30)
+            form.Controls.Add(pb)
+            form.Show()
+            pb.LoadImage(MakePng())
+            pb.OpenLens()
+            GetType(Control).GetMethod("OnMouseMove", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pb, New Object() {New MouseEventArgs(MouseButtons.None, 0, 20, 15, 0)})
+            AssertQuadrants(Shown(OwnedBox(form, "picLens")))
+            pb.OpenThumbnail()
+            AssertQuadrants(Shown(OwnedBox(form, "picThumbnail")))
+            pb.CloseLens()
+            pb.CloseThumbnail()
+        End Using
+    End Sub
+
+    Private Shared Function OwnedBox(form As Form, name As String) As PictureBox
+        Return form.OwnedForms.Select(Function(f) f.Controls(name)).OfType(Of PictureBox)().Last()
+    End Function
+
+    Private Shared Function Shown(box As PictureBox) As Bitmap
+        Dim bmp As New Bitmap(box.Width, box.Height)
+        box.DrawToBitmap(bmp, New Rectangle(Point.Empty, bmp.Size))
+        Return bmp
+    End Function
+
+    ' Red top left, blue top right, green bottom left, yellow bottom right; by default sampled at
+    ' a quarter of the way in from each corner.
+    Private Shared Sub AssertQuadrants(bmp As Bitmap, Optional topLeft As Point = Nothing, Optional bottomRight As Point = Nothing)
+        Using bmp
+            If topLeft.IsEmpty Then
+                topLeft = New Point(bmp.Width \ 4, bmp.Height \ 4)
+                bottomRight = New Point(bmp.Width * 3 \ 4, bmp.Height * 3 \ 4)
+            End If
+            Assert.Equal(Color.Red.ToArgb(), bmp.GetPixel(topLeft.X, topLeft.Y).ToArgb())
+            Assert.Equal(Color.Blue.ToArgb(), bmp.GetPixel(bottomRight.X, topLeft.Y).ToArgb())
+            Assert.Equal(Color.Lime.ToArgb(), bmp.GetPixel(topLeft.X, bottomRight.Y).ToArgb())
+            Assert.Equal(Color.Yellow.ToArgb(), bmp.GetPixel(bottomRight.X, bottomRight.Y).ToArgb())
+        End Using
+    End Sub
+
     <Fact>
     Public Sub GetFreeImageWithNoImageThrowsNoImageLoaded()
         Using pb As New PictureBoxPlus()
