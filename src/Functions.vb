@@ -815,7 +815,7 @@ Public Module Functions
         Return qualificatore + expr + qualificatore
     End Function
     Public Function RemoveQualifier(ByVal expr As String, Optional ByVal qualificatore As String = "'") As String
-        If BetweenQualifier(expr) Then
+        If BetweenQualifier(expr, qualificatore) Then
             ' Drops the first and last characters. '' becomes an empty string.
             expr = expr.Remove(0, 1)
             expr = expr.Remove(expr.Length - 1, 1)

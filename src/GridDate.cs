@@ -207,13 +207,26 @@ namespace WinForm.GridDate
 			// Starts from the days before the month, taking the leap or common row by the same
 			// leap rule as above.
 			long nn = DAYS_OF_MONTHS[ ( ( ( 0 == ( y % 400 ) ) || ( ( 0 != ( y % 100 ) ) && ( 0 == ( y % 4 ) ) ) ) ? 1 : 0 ), mm - 1 ];
-			// Adds the days of the years before: year 0, a leap year, then 365 for each of years
-			// 1 .. yy-1 plus their leap days by the Gregorian rule. For example, 2003-03-01 gives
-			// 59 + 366 + 2002*365 + (500 - 20 + 5) + 1 = 731641 days.
-			y = yy - 1;
-			nn += 366 + y * DAYS_PER_YEARS + y / 4 - y / 100 + y / 400;
+			// Adds whole 400-, 100- and 4-year cycles of the year number, keeping each remainder
+			// for the next step.
+			nn += ( y / 400 ) * DAYS_PER_400_YEARS;
+			y %= 400;
+			nn += ( y / 100 ) * DAYS_PER_100_YEARS;
+			y %= 100;
+			nn += ( y / 4 ) * DAYS_PER_4_YEARS;
+			y %= 4;
+			if( yy % 400 >= 100 && yy % 100 < 4 ) ++nn;	// the first century of a 400 has 36525 days, a 4-year block from a common century year 1460
+			// Adds the last zero to three years one by one, checking each for a leap day. For
+			// example, 2003-03-01 gives 59 + 5*146097 + (366+365+365) + 1 = 731641 days.
+			for( int ii = y; ii > 0; --ii )
+			{
+				int j = yy - ii;
+				nn += DAYS_PER_YEARS;
+				if( ( 0 == ( j % 400 ) ) || ( ( 0 != ( j % 100 ) ) && ( 0 == ( j % 4 ) ) ) )
+					++nn;
+			}
 			nn += dd;
-			// For example, 2000-01-01 00:00:00 has nn = 0 + 366 + 1999*365 + (499 - 19 + 4) + 1 = 730486, giving
+			// For example, 2000-01-01 00:00:00 has nn = 0 + 5*146097 + 1 = 730486, giving
 			// 730486*86400 = 63113990400 seconds before TimeZone is subtracted.
 			m_seconds = TimeFomula( nn + dayadd, HH, MM, SS ) - TimeZone;
 		}

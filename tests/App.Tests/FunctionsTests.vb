@@ -26,6 +26,8 @@ Public Class FunctionsTests
         Assert.Equal("'IT''S ok'", Functions.Evaluate("toupper('it''s') + ' ok'"))
         Assert.Equal("'01/01/2021'", Functions.Evaluate("dateadd('d', 1, '31/12/2020')"))
         Assert.Equal("'Thursday'", Functions.Evaluate("dayofweek('31/12/2020')"))
+        Assert.Equal("abc", Functions.RemoveQualifier("#abc#", "#"))
+        Assert.Equal("'abc'", Functions.RemoveQualifier("'abc'", "#"))
         Assert.ThrowsAny(Of Exception)(Function() Functions.Evaluate("2+"))
     End Sub
 
