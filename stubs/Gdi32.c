@@ -44,6 +44,11 @@ int SetStretchBltMode(void *hdc, int mode)
     return previous;
 }
 
+static int clamp(int value, int last)
+{
+    return value < 0 ? 0 : value > last ? last : value;
+}
+
 /* Returns the number of scan lines copied, 0 when nothing is drawn. */
 int StretchDIBits(void *hdc, int xDest, int yDest, int destWidth, int destHeight,
                   int xSrc, int ySrc, int srcWidth, int srcHeight,
@@ -65,18 +70,21 @@ int StretchDIBits(void *hdc, int xDest, int yDest, int destWidth, int destHeight
     int w = x1 - x0, h = y1 - y0;
 
     /* A top-down 32-bit copy of that part: libgdiplus draws nothing from bottom-up rows given with
-     * a negative stride. */
-    uint32_t *pixels = malloc((size_t)w * h * 4);
+     * a negative stride. It has a border of one pixel, the image's next one or the edge's own, for
+     * the stretch to blend with instead of fading to transparent. */
+    int pw = w + 2, ph = h + 2;
+    uint32_t *pixels = malloc((size_t)pw * ph * 4);
     if (!pixels) return 0;
-    for (int y = 0; y < h; y++) {
-        const uint8_t *row = bits + (size_t)(height - 1 - (y0 + y)) * stride;
-        for (int x = 0; x < w; x++) {
-            int i = x0 + x;
+    for (int y = 0; y < ph; y++) {
+        int j = clamp(y0 - 1 + y, height - 1);
+        const uint8_t *row = bits + (size_t)(height - 1 - j) * stride;
+        for (int x = 0; x < pw; x++) {
+            int i = clamp(x0 - 1 + x, width - 1);
             const uint8_t *bgr;
             if (bpp == 24) bgr = row + i * 3;
             else if (bpp == 32) bgr = row + i * 4;
             else bgr = palette + 4 * ((row[i * bpp / 8] >> (8 - bpp - i * bpp % 8)) & ((1 << bpp) - 1));
-            pixels[(size_t)y * w + x] = 0xFF000000u | (uint32_t)bgr[2] << 16 | (uint32_t)bgr[1] << 8 | bgr[0];
+            pixels[(size_t)y * pw + x] = 0xFF000000u | (uint32_t)bgr[2] << 16 | (uint32_t)bgr[1] << 8 | bgr[0];
         }
     }
 
@@ -84,13 +92,13 @@ int StretchDIBits(void *hdc, int xDest, int yDest, int destWidth, int destHeight
     void *graphics = hdc, *bitmap = NULL;
     int mode, copied = 0;
     if (GdipReleaseDC(graphics, hdc) == 0) {
-        if (GdipCreateBitmapFromScan0(w, h, w * 4, PixelFormat32bppARGB, (uint8_t *)pixels, &bitmap) == 0) {
+        if (GdipCreateBitmapFromScan0(pw, ph, pw * 4, PixelFormat32bppARGB, (uint8_t *)pixels, &bitmap) == 0) {
             float sx = (float)destWidth / srcWidth, sy = (float)destHeight / srcHeight;
             GdipGetInterpolationMode(graphics, &mode);
             GdipSetInterpolationMode(graphics, stretch_mode == HALFTONE ? InterpolationModeHighQualityBilinear
                                                                          : InterpolationModeNearestNeighbor);
             if (GdipDrawImageRectRect(graphics, bitmap, xDest + (x0 - xSrc) * sx, yDest + (y0 - top) * sy,
-                                      w * sx, h * sy, 0, 0, w, h, UnitPixel, NULL, NULL, NULL) == 0)
+                                      w * sx, h * sy, 1, 1, w, h, UnitPixel, NULL, NULL, NULL) == 0)
                 copied = h;
             GdipSetInterpolationMode(graphics, mode);
             GdipDisposeImage(bitmap);
