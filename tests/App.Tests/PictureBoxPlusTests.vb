@@ -59,13 +59,18 @@ Public Class PictureBoxPlusTests
             form.Show()
             pb.LoadImage(MakePng())
             pb.OpenLens()
-            GetType(Control).GetMethod("OnMouseMove", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pb, New Object() {New MouseEventArgs(MouseButtons.None, 0, 20, 15, 0)})
+            MoveMouse(pb, 20, 15)
             AssertQuadrants(Shown(OwnedBox(form, "picLens")))
             pb.OpenThumbnail()
             AssertQuadrants(Shown(OwnedBox(form, "picThumbnail")))
             pb.CloseLens()
             pb.CloseThumbnail()
         End Using
+    End Sub
+
+    ' The mouse moving over the control, as the host's window would report it.
+    Private Shared Sub MoveMouse(pb As PictureBoxPlus, x As Integer, y As Integer)
+        GetType(Control).GetMethod("OnMouseMove", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pb, New Object() {New MouseEventArgs(MouseButtons.None, 0, x, y, 0)})
     End Sub
 
     Private Shared Function OwnedBox(form As Form, name As String) As PictureBox
@@ -137,7 +142,7 @@ Public Class PictureBoxPlusTests
         Using pb As New PictureBoxPlus()
             pb.ZoomFactor = 2
             pb.ScrollPosition = New Point(10, 20)
-            GetType(Control).GetMethod("OnMouseMove", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pb, New Object() {New MouseEventArgs(MouseButtons.None, 0, 30, 40, 0)})
+            MoveMouse(pb, 30, 40)
             Assert.Equal(New Point(20, 30), GetType(PictureBoxPlus).GetField("mCurrentMouse", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(pb))
         End Using
     End Sub
