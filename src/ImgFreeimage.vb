@@ -49,6 +49,7 @@ Namespace WinForm
                 If CInt(FreeImageAPI.FreeImage.GetWidth(mImage)) = 0 Or CInt(FreeImageAPI.FreeImage.GetHeight(mImage)) = 0 Then
                     'se non riesce a leggere le dimensioni considera l'immagine non valida
                     UnloadImage(mImage)
+                    mImage = Nothing
                     Throw New Exception(My.Resources.Messages.InvalidImage.Replace("{0}", filename))
                 End If
             Catch ex As Exception
@@ -156,7 +157,9 @@ Namespace WinForm
         Public Function SetBitmap(bitmap As System.Drawing.Bitmap, srcRect As Rectangle, destPoint As Point, Optional alpha As Integer = 256) As Boolean
             ' The region is first forced to 32 bpp, so it only ever needs converting down to the
             ' target depth.
-            Dim lImage As FIBITMAP = FreeImageAPI.FreeImage.CreateFromBitmap(bitmap.Clone(srcRect, System.Drawing.Imaging.PixelFormat.Format32bppPArgb))
+            Dim lClone As System.Drawing.Bitmap = bitmap.Clone(srcRect, System.Drawing.Imaging.PixelFormat.Format32bppPArgb)
+            Dim lImage As FIBITMAP = FreeImageAPI.FreeImage.CreateFromBitmap(lClone)
+            lClone.Dispose()
             Dim bpp_lImage As UInteger = FreeImageAPI.FreeImage.GetBPP(lImage)
             Dim bpp_mImage As UInteger = FreeImageAPI.FreeImage.GetBPP(mImage)
             ' Paste needs matching depths. For 1, 4 and 8 bpp targets the region goes through
@@ -164,20 +167,20 @@ Namespace WinForm
             If bpp_lImage > bpp_mImage Then
                 Select Case bpp_mImage
                     Case 1
-                        lImage = FreeImageAPI.FreeImage.ConvertToGreyscale(lImage)
-                        lImage = FreeImageAPI.FreeImage.ConvertColorDepth(lImage, FREE_IMAGE_COLOR_DEPTH.FICD_01_BPP)
+                        lImage = SwapImage(lImage, FreeImageAPI.FreeImage.ConvertToGreyscale(lImage))
+                        lImage = SwapImage(lImage, FreeImageAPI.FreeImage.ConvertColorDepth(lImage, FREE_IMAGE_COLOR_DEPTH.FICD_01_BPP))
                     Case 4
-                        lImage = FreeImageAPI.FreeImage.ConvertToGreyscale(lImage)
-                        lImage = FreeImageAPI.FreeImage.ConvertColorDepth(lImage, FREE_IMAGE_COLOR_DEPTH.FICD_04_BPP)
+                        lImage = SwapImage(lImage, FreeImageAPI.FreeImage.ConvertToGreyscale(lImage))
+                        lImage = SwapImage(lImage, FreeImageAPI.FreeImage.ConvertColorDepth(lImage, FREE_IMAGE_COLOR_DEPTH.FICD_04_BPP))
                     Case 8
-                        lImage = FreeImageAPI.FreeImage.ConvertToGreyscale(lImage)
-                        lImage = FreeImageAPI.FreeImage.ConvertColorDepth(lImage, FREE_IMAGE_COLOR_DEPTH.FICD_08_BPP)
+                        lImage = SwapImage(lImage, FreeImageAPI.FreeImage.ConvertToGreyscale(lImage))
+                        lImage = SwapImage(lImage, FreeImageAPI.FreeImage.ConvertColorDepth(lImage, FREE_IMAGE_COLOR_DEPTH.FICD_08_BPP))
                     Case 16
-                        lImage = FreeImageAPI.FreeImage.ConvertColorDepth(lImage, FREE_IMAGE_COLOR_DEPTH.FICD_16_BPP)
+                        lImage = SwapImage(lImage, FreeImageAPI.FreeImage.ConvertColorDepth(lImage, FREE_IMAGE_COLOR_DEPTH.FICD_16_BPP))
                     Case 24
-                        lImage = FreeImageAPI.FreeImage.ConvertColorDepth(lImage, FREE_IMAGE_COLOR_DEPTH.FICD_24_BPP)
+                        lImage = SwapImage(lImage, FreeImageAPI.FreeImage.ConvertColorDepth(lImage, FREE_IMAGE_COLOR_DEPTH.FICD_24_BPP))
                     Case 32
-                        lImage = FreeImageAPI.FreeImage.ConvertColorDepth(lImage, FREE_IMAGE_COLOR_DEPTH.FICD_32_BPP)
+                        lImage = SwapImage(lImage, FreeImageAPI.FreeImage.ConvertColorDepth(lImage, FREE_IMAGE_COLOR_DEPTH.FICD_32_BPP))
                 End Select
             End If
             ' An alpha above 255, as in the default 256, pastes without blending. Values from 0 to
@@ -261,6 +264,13 @@ Namespace WinForm
             lImage = Nothing
             GC.Collect()
         End Sub
+
+        Private Function SwapImage(oldImage As FIBITMAP, newImage As FIBITMAP) As FIBITMAP
+            If Not newImage.Equals(oldImage) Then
+                UnloadImage(oldImage)
+            End If
+            Return newImage
+        End Function
 
         ''' <summary>
         ''' Grey ramps for paletted depths only. Because R = G = B in each entry, the byte order of
