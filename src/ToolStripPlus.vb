@@ -238,6 +238,7 @@ Partial Public Class ToolStripPlus
             Me.ResumeLayout()
         ElseIf lRet = DialogResult.Cancel Then
         End If
+        lfrmToolBarEdit.Dispose()
         Return lRet
     End Function
 
