@@ -99,28 +99,30 @@ Partial Public Class ToolStripPlus
             Next
             ' Each matched entry is appended to the end, so the saved order becomes the shown
             ' order after any still-hidden buttons.
-            For lCont As Integer = 0 To toolStripSetting.ToolStripItemSettings.Count - 1
-                If toolStripSetting.ToolStripItemSettings(lCont).ToolStripItemVisible Then
-                    If toolStripSetting.ToolStripItemSettings(lCont).ToolStripItemName = lSeparatorName Then
-                        Dim lSep As New ToolStripSeparator
-                        ' Only the plain lSeparatorName is ever saved, so this suffix is never
-                        ' read back.
-                        lSep.Name = lSeparatorName & New Random().Next.ToString
-                        Items.Add(lSep)
-                    Else
-                        For Each lObj As ToolStripItem In lListOfToolStripItems
-                            If toolStripSetting.ToolStripItemSettings(lCont).ToolStripItemName = lObj.Name Then
-                                ' Removing the item by key and adding it again moves it to the end
-                                ' of Items.
-                                Dim lOldItem As ToolStripItem = Items(lObj.Name)
-                                lOldItem.Visible = True
-                                Items.RemoveByKey(lObj.Name)
-                                Items.Add(lOldItem)
-                            End If
-                        Next
+            If Not IsNothing(toolStripSetting.ToolStripItemSettings) Then
+                For lCont As Integer = 0 To toolStripSetting.ToolStripItemSettings.Count - 1
+                    If toolStripSetting.ToolStripItemSettings(lCont).ToolStripItemVisible Then
+                        If toolStripSetting.ToolStripItemSettings(lCont).ToolStripItemName = lSeparatorName Then
+                            Dim lSep As New ToolStripSeparator
+                            ' Only the plain lSeparatorName is ever saved, so this suffix is never
+                            ' read back.
+                            lSep.Name = lSeparatorName & New Random().Next.ToString
+                            Items.Add(lSep)
+                        Else
+                            For Each lObj As ToolStripItem In lListOfToolStripItems
+                                If toolStripSetting.ToolStripItemSettings(lCont).ToolStripItemName = lObj.Name Then
+                                    ' Removing the item by key and adding it again moves it to the end
+                                    ' of Items.
+                                    Dim lOldItem As ToolStripItem = Items(lObj.Name)
+                                    lOldItem.Visible = True
+                                    Items.RemoveByKey(lObj.Name)
+                                    Items.Add(lOldItem)
+                                End If
+                            Next
+                        End If
                     End If
-                End If
-            Next
+                Next
+            End If
             Me.ResumeLayout()
             Return True
         End If

@@ -77,22 +77,27 @@ Public Class ToolStripSettings
         Dim fi As New  _
             IO.FileInfo(settingsFile)
         blnExisting = False
-        If fi.Exists Then
-            s = fi.OpenRead
-            ' Use the Deserialize method to read the stream and construct
-            ' the object.
-            Dim lReadSetting As ToolStripSettings = _
-                CType(x.Deserialize(s), ToolStripSettings)
-            ' The contents are replaced, not merged. Entries are copied from the deserialized
-            ' instance.
-            Clear()
-            For I As Integer = 0 To _
-                lReadSetting.mToolStripItemSettings.Count - 1
-                Add(lReadSetting.mToolStripItemSettings(I).ToolStripItemName, lReadSetting.mToolStripItemSettings(I).ToolStripItemVisible)
-            Next
-            blnExisting = True
-        End If
-        If Not s Is Nothing Then s.Close()
+        Try
+            If fi.Exists Then
+                s = fi.OpenRead
+                ' Use the Deserialize method to read the stream and construct
+                ' the object.
+                Dim lReadSetting As ToolStripSettings = _
+                    CType(x.Deserialize(s), ToolStripSettings)
+                ' The contents are replaced, not merged. Entries are copied from the deserialized
+                ' instance.
+                Clear()
+                If Not IsNothing(lReadSetting.mToolStripItemSettings) Then
+                    For I As Integer = 0 To _
+                        lReadSetting.mToolStripItemSettings.Count - 1
+                        Add(lReadSetting.mToolStripItemSettings(I).ToolStripItemName, lReadSetting.mToolStripItemSettings(I).ToolStripItemVisible)
+                    Next
+                End If
+                blnExisting = True
+            End If
+        Finally
+            If Not s Is Nothing Then s.Close()
+        End Try
         Return blnExisting
     End Function
 
