@@ -49,6 +49,17 @@ Public Class ToolStripPlusTests
     End Sub
 
     <Fact>
+    Public Sub LoadLayoutReadsAnEmptyLayoutAndLetsGoOfABadFile()
+        Dim empty As New ToolStripPlus With {.Name = "tsTest"}
+        empty.SaveLayout()
+        Assert.True(empty.LoadLayout())
+
+        File.WriteAllText(layoutFile, "<Other />")
+        Assert.Throws(Of InvalidOperationException)(Function() strip.LoadLayout())
+        File.WriteAllText(layoutFile, "")
+    End Sub
+
+    <Fact>
     Public Sub UserCustomizeReordersAndHidesItems()
         ' Drives the modal dialog: c up to the top, b out, a separator after c, then OK.
         Dim t As New Timer With {.Interval = 50}
