@@ -94,19 +94,22 @@ Public Class DataGridViewSettings
         Dim fi As New  _
             IO.FileInfo(settingsFile)
         blnExisting = False
-        If fi.Exists Then
-            s = fi.OpenRead
-            ' Use the Deserialize method to read the stream and construct
-            ' the object.
-            Dim lReadSetting As DataGridViewSettings = _
-                CType(x.Deserialize(s), DataGridViewSettings)
-            ' The contents are replaced, not merged.
-            mDataGridViewStyle = lReadSetting.mDataGridViewStyle
-            mSortedColumn = lReadSetting.mSortedColumn
-            mSortOrder = lReadSetting.mSortOrder
-            blnExisting = True
-        End If
-        If Not s Is Nothing Then s.Close()
+        Try
+            If fi.Exists Then
+                s = fi.OpenRead
+                ' Use the Deserialize method to read the stream and construct
+                ' the object.
+                Dim lReadSetting As DataGridViewSettings = _
+                    CType(x.Deserialize(s), DataGridViewSettings)
+                ' The contents are replaced, not merged.
+                mDataGridViewStyle = lReadSetting.mDataGridViewStyle
+                mSortedColumn = lReadSetting.mSortedColumn
+                mSortOrder = lReadSetting.mSortOrder
+                blnExisting = True
+            End If
+        Finally
+            If Not s Is Nothing Then s.Close()
+        End Try
         Return blnExisting
     End Function
 
