@@ -36,21 +36,24 @@ Public Class EditSettings
         x = New XmlSerializer(GetType(EditSettings))
         Dim fi As New IO.FileInfo(settingsFile)
         blnExisting = False
-        If fi.Exists Then
-            s = fi.OpenRead
-            Dim lReadSetting As EditSettings = _
-                CType(x.Deserialize(s), EditSettings)
-            ' The values are copied from the deserialized instance into this one.
-            FontName = lReadSetting.FontName
-            FontSize = lReadSetting.FontSize
-            FontBold = lReadSetting.FontBold
-            FontItalic = lReadSetting.FontItalic
-            FontUnderline = lReadSetting.FontUnderline
-            FontStrikeout = lReadSetting.FontStrikeout
-            FontColor = lReadSetting.FontColor
-            blnExisting = True
-        End If
-        If Not s Is Nothing Then s.Close()
+        Try
+            If fi.Exists Then
+                s = fi.OpenRead
+                Dim lReadSetting As EditSettings = _
+                    CType(x.Deserialize(s), EditSettings)
+                ' The values are copied from the deserialized instance into this one.
+                FontName = lReadSetting.FontName
+                FontSize = lReadSetting.FontSize
+                FontBold = lReadSetting.FontBold
+                FontItalic = lReadSetting.FontItalic
+                FontUnderline = lReadSetting.FontUnderline
+                FontStrikeout = lReadSetting.FontStrikeout
+                FontColor = lReadSetting.FontColor
+                blnExisting = True
+            End If
+        Finally
+            If Not s Is Nothing Then s.Close()
+        End Try
         Return blnExisting
     End Function
 
