@@ -126,6 +126,10 @@ Public Class DataGridViewPlusTests
             Assert.True(mGrid.LoadLayout("test"))
             Assert.Equal(140, mGrid.Columns("Name").Width)
             Assert.Equal("Qty", mSource.Sort)
+            ' A file that holds no grid layout throws, and is let go for the next save.
+            File.WriteAllText(Application.LocalUserAppDataPath & "\frmTest_dgv_test.xml", "<Other />")
+            Assert.Throws(Of InvalidOperationException)(Function() mGrid.LoadLayout("test"))
+            Assert.True(mGrid.SaveLayout("test"))
         Finally
             File.Delete(Application.LocalUserAppDataPath & "\frmTest_dgv_test.xml")
         End Try
