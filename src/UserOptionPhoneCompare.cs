@@ -611,8 +611,8 @@ namespace WinForm
 			{
 				try
 				{
-					double	min;
-					if(double.TryParse(this.m_TextMaxMoney.Text,out min) == true)	return min;
+					double	max;
+					if(double.TryParse(this.m_TextMaxMoney.Text,out max) == true)	return max;
 					return 0;
 				}
 				catch

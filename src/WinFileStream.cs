@@ -26,17 +26,17 @@ namespace WinForm
         {
             // The same dialog setup is repeated in every handler, so a change here has to be made
             // in all eighteen.
-            OpenFileDialog openFolderDialog = new OpenFileDialog();
-            openFolderDialog.Title = "请选择要打开的文件";
+            OpenFileDialog openFileDialog = new OpenFileDialog();
+            openFileDialog.Title = "请选择要打开的文件";
             // With several files picked, FileName holds only the first, so only that one is
             // opened.
-            openFolderDialog.Multiselect = true;
-            openFolderDialog.InitialDirectory = "C:\\";
-            openFolderDialog.Filter = "文本文件 | *.txt";
+            openFileDialog.Multiselect = true;
+            openFileDialog.InitialDirectory = "C:\\";
+            openFileDialog.Filter = "文本文件 | *.txt";
             // The dialog's result is not checked. Cancel leaves FileName empty, and the test below
             // is what stops the stream from being opened then.
-            openFolderDialog.ShowDialog();
-            string strFileName = openFolderDialog.FileName;
+            openFileDialog.ShowDialog();
+            string strFileName = openFileDialog.FileName;
             if (strFileName == "")
                 return;
             // The empty using block opens the stream and disposes it straight away, releasing the
@@ -54,13 +54,13 @@ namespace WinForm
         /// </summary>
         private void button_Truncate_ReadWrite_Click(object sender, EventArgs e)
         {
-            OpenFileDialog openFolderDialog = new OpenFileDialog();
-            openFolderDialog.Title = "请选择要打开的文件";
-            openFolderDialog.Multiselect = true;
-            openFolderDialog.InitialDirectory = "C:\\";
-            openFolderDialog.Filter = "文本文件 | *.txt";
-            openFolderDialog.ShowDialog();
-            string strFileName = openFolderDialog.FileName;
+            OpenFileDialog openFileDialog = new OpenFileDialog();
+            openFileDialog.Title = "请选择要打开的文件";
+            openFileDialog.Multiselect = true;
+            openFileDialog.InitialDirectory = "C:\\";
+            openFileDialog.Filter = "文本文件 | *.txt";
+            openFileDialog.ShowDialog();
+            string strFileName = openFileDialog.FileName;
             if (strFileName == "")
                 return;
             using (FileStream fs = new FileStream(strFileName, FileMode.Truncate, FileAccess.ReadWrite))
@@ -74,13 +74,13 @@ namespace WinForm
         /// </summary>
         private void button_Truncate_Write_Click(object sender, EventArgs e)
         {
-            OpenFileDialog openFolderDialog = new OpenFileDialog();
-            openFolderDialog.Title = "请选择要打开的文件";
-            openFolderDialog.Multiselect = true;
-            openFolderDialog.InitialDirectory = "C:\\";
-            openFolderDialog.Filter = "文本文件 | *.txt";
-            openFolderDialog.ShowDialog();
-            string strFileName = openFolderDialog.FileName;
+            OpenFileDialog openFileDialog = new OpenFileDialog();
+            openFileDialog.Title = "请选择要打开的文件";
+            openFileDialog.Multiselect = true;
+            openFileDialog.InitialDirectory = "C:\\";
+            openFileDialog.Filter = "文本文件 | *.txt";
+            openFileDialog.ShowDialog();
+            string strFileName = openFileDialog.FileName;
             if (strFileName == "")
                 return;
             using (FileStream fs = new FileStream(strFileName, FileMode.Truncate, FileAccess.Write))
@@ -95,12 +95,12 @@ namespace WinForm
         /// </summary>
         private void button_OpenOrCreate_Read_Click(object sender, EventArgs e)
         {
-            OpenFileDialog openFolderDialog = new OpenFileDialog();
-            openFolderDialog.Title = "请选择要打开的文件";
-            openFolderDialog.Multiselect = true;
-            openFolderDialog.InitialDirectory = "C:\\";
-            openFolderDialog.ShowDialog();
-            string strFileName = openFolderDialog.FileName;
+            OpenFileDialog openFileDialog = new OpenFileDialog();
+            openFileDialog.Title = "请选择要打开的文件";
+            openFileDialog.Multiselect = true;
+            openFileDialog.InitialDirectory = "C:\\";
+            openFileDialog.ShowDialog();
+            string strFileName = openFileDialog.FileName;
             if (strFileName == "")
                 return;
             using (FileStream fs = new FileStream(strFileName, FileMode.OpenOrCreate, FileAccess.Read))
@@ -115,13 +115,13 @@ namespace WinForm
         /// </summary>
         private void button_OpenOrCreate_ReadWrite_Click(object sender, EventArgs e)
         {
-            OpenFileDialog openFolderDialog = new OpenFileDialog();
-            openFolderDialog.Title = "请选择要打开的文件";
-            openFolderDialog.Multiselect = true;
-            openFolderDialog.InitialDirectory = "C:\\";
-            openFolderDialog.Filter = "文本文件 | *.txt";
-            openFolderDialog.ShowDialog();
-            string strFileName = openFolderDialog.FileName;
+            OpenFileDialog openFileDialog = new OpenFileDialog();
+            openFileDialog.Title = "请选择要打开的文件";
+            openFileDialog.Multiselect = true;
+            openFileDialog.InitialDirectory = "C:\\";
+            openFileDialog.Filter = "文本文件 | *.txt";
+            openFileDialog.ShowDialog();
+            string strFileName = openFileDialog.FileName;
             if (strFileName == "")
                 return;
             using (FileStream fs = new FileStream(strFileName, FileMode.OpenOrCreate, FileAccess.ReadWrite))
@@ -136,13 +136,13 @@ namespace WinForm
         /// </summary>
         private void button_OpenOrCreate_Write_Click(object sender, EventArgs e)
         {
-            OpenFileDialog openFolderDialog = new OpenFileDialog();
-            openFolderDialog.Title = "请选择要打开的文件";
-            openFolderDialog.Multiselect = true;
-            openFolderDialog.InitialDirectory = "C:\\";
-            openFolderDialog.Filter = "文本文件 | *.txt";
-            openFolderDialog.ShowDialog();
-            string strFileName = openFolderDialog.FileName;
+            OpenFileDialog openFileDialog = new OpenFileDialog();
+            openFileDialog.Title = "请选择要打开的文件";
+            openFileDialog.Multiselect = true;
+            openFileDialog.InitialDirectory = "C:\\";
+            openFileDialog.Filter = "文本文件 | *.txt";
+            openFileDialog.ShowDialog();
+            string strFileName = openFileDialog.FileName;
             if (strFileName == "")
                 return;
             using (FileStream fs = new FileStream(strFileName, FileMode.OpenOrCreate, FileAccess.Write))
@@ -157,13 +157,13 @@ namespace WinForm
         /// </summary>
         private void button_Open_Read_Click(object sender, EventArgs e)
         {
-            OpenFileDialog openFolderDialog = new OpenFileDialog();
-            openFolderDialog.Title = "请选择要打开的文件";
-            openFolderDialog.Multiselect = true;
-            openFolderDialog.InitialDirectory = "C:\\";
-            openFolderDialog.Filter = "文本文件 | *.txt";
-            openFolderDialog.ShowDialog();
-            string strFileName = openFolderDialog.FileName;
+            OpenFileDialog openFileDialog = new OpenFileDialog();
+            openFileDialog.Title = "请选择要打开的文件";
+            openFileDialog.Multiselect = true;
+            openFileDialog.InitialDirectory = "C:\\";
+            openFileDialog.Filter = "文本文件 | *.txt";
+            openFileDialog.ShowDialog();
+            string strFileName = openFileDialog.FileName;
             if (strFileName == "")
                 return;
             using (FileStream fs = new FileStream(strFileName, FileMode.Open, FileAccess.Read))
@@ -178,13 +178,13 @@ namespace WinForm
         /// </summary>
         private void button_Open_ReadWrite_Click(object sender, EventArgs e)
         {
-            OpenFileDialog openFolderDialog = new OpenFileDialog();
-            openFolderDialog.Title = "请选择要打开的文件";
-            openFolderDialog.Multiselect = true;
-            openFolderDialog.InitialDirectory = "C:\\";
-            openFolderDialog.Filter = "文本文件 | *.txt";
-            openFolderDialog.ShowDialog();
-            string strFileName = openFolderDialog.FileName;
+            OpenFileDialog openFileDialog = new OpenFileDialog();
+            openFileDialog.Title = "请选择要打开的文件";
+            openFileDialog.Multiselect = true;
+            openFileDialog.InitialDirectory = "C:\\";
+            openFileDialog.Filter = "文本文件 | *.txt";
+            openFileDialog.ShowDialog();
+            string strFileName = openFileDialog.FileName;
             if (strFileName == "")
                 return;
             using (FileStream fs = new FileStream(strFileName, FileMode.Open, FileAccess.ReadWrite))
@@ -198,13 +198,13 @@ namespace WinForm
         /// </summary>
         private void button_Open_Write_Click(object sender, EventArgs e)
         {
-            OpenFileDialog openFolderDialog = new OpenFileDialog();
-            openFolderDialog.Title = "请选择要打开的文件";
-            openFolderDialog.Multiselect = true;
-            openFolderDialog.InitialDirectory = "C:\\";
-            openFolderDialog.Filter = "文本文件 | *.txt";
-            openFolderDialog.ShowDialog();
-            string strFileName = openFolderDialog.FileName;
+            OpenFileDialog openFileDialog = new OpenFileDialog();
+            openFileDialog.Title = "请选择要打开的文件";
+            openFileDialog.Multiselect = true;
+            openFileDialog.InitialDirectory = "C:\\";
+            openFileDialog.Filter = "文本文件 | *.txt";
+            openFileDialog.ShowDialog();
+            string strFileName = openFileDialog.FileName;
             if (strFileName == "")
                 return;
             using (FileStream fs = new FileStream(strFileName, FileMode.Open, FileAccess.Write))
@@ -219,13 +219,13 @@ namespace WinForm
         /// </summary>
         private void button_CreateNew_Read_Click(object sender, EventArgs e)
         {
-            OpenFileDialog openFolderDialog = new OpenFileDialog();
-            openFolderDialog.Title = "请选择要打开的文件";
-            openFolderDialog.Multiselect = true;
-            openFolderDialog.InitialDirectory = "C:\\";
-            openFolderDialog.Filter = "文本文件 | *.txt";
-            openFolderDialog.ShowDialog();
-            string strFileName = openFolderDialog.FileName;
+            OpenFileDialog openFileDialog = new OpenFileDialog();
+            openFileDialog.Title = "请选择要打开的文件";
+            openFileDialog.Multiselect = true;
+            openFileDialog.InitialDirectory = "C:\\";
+            openFileDialog.Filter = "文本文件 | *.txt";
+            openFileDialog.ShowDialog();
+            string strFileName = openFileDialog.FileName;
             if (strFileName == "")
                 return;
             using (FileStream fs = new FileStream(strFileName, FileMode.CreateNew, FileAccess.Read))
@@ -240,13 +240,13 @@ namespace WinForm
         /// </summary>
         private void button_CreateNew_ReadWrite_Click(object sender, EventArgs e)
         {
-            OpenFileDialog openFolderDialog = new OpenFileDialog();
-            openFolderDialog.Title = "请选择要打开的文件";
-            openFolderDialog.Multiselect = true;
-            openFolderDialog.InitialDirectory = "C:\\";
-            openFolderDialog.Filter = "文本文件 | *.txt";
-            openFolderDialog.ShowDialog();
-            string strFileName = openFolderDialog.FileName;
+            OpenFileDialog openFileDialog = new OpenFileDialog();
+            openFileDialog.Title = "请选择要打开的文件";
+            openFileDialog.Multiselect = true;
+            openFileDialog.InitialDirectory = "C:\\";
+            openFileDialog.Filter = "文本文件 | *.txt";
+            openFileDialog.ShowDialog();
+            string strFileName = openFileDialog.FileName;
             if (strFileName == "")
                 return;
             using (FileStream fs = new FileStream(strFileName, FileMode.CreateNew, FileAccess.ReadWrite))
@@ -261,13 +261,13 @@ namespace WinForm
         /// </summary>
         private void button_CreateNew_Write_Click(object sender, EventArgs e)
         {
-            OpenFileDialog openFolderDialog = new OpenFileDialog();
-            openFolderDialog.Title = "请选择要打开的文件";
-            openFolderDialog.Multiselect = true;
-            openFolderDialog.InitialDirectory = "C:\\";
-            openFolderDialog.Filter = "文本文件 | *.txt";
-            openFolderDialog.ShowDialog();
-            string strFileName = openFolderDialog.FileName;
+            OpenFileDialog openFileDialog = new OpenFileDialog();
+            openFileDialog.Title = "请选择要打开的文件";
+            openFileDialog.Multiselect = true;
+            openFileDialog.InitialDirectory = "C:\\";
+            openFileDialog.Filter = "文本文件 | *.txt";
+            openFileDialog.ShowDialog();
+            string strFileName = openFileDialog.FileName;
             if (strFileName == "")
                 return;
             using (FileStream fs = new FileStream(strFileName, FileMode.CreateNew, FileAccess.Write))
@@ -281,13 +281,13 @@ namespace WinForm
         /// </summary>
         private void button_Create_Read_Click(object sender, EventArgs e)
         {
-            OpenFileDialog openFolderDialog = new OpenFileDialog();
-            openFolderDialog.Title = "请选择要打开的文件";
-            openFolderDialog.Multiselect = true;
-            openFolderDialog.InitialDirectory = "C:\\";
-            openFolderDialog.Filter = "文本文件 | *.txt";
-            openFolderDialog.ShowDialog();
-            string strFileName = openFolderDialog.FileName;
+            OpenFileDialog openFileDialog = new OpenFileDialog();
+            openFileDialog.Title = "请选择要打开的文件";
+            openFileDialog.Multiselect = true;
+            openFileDialog.InitialDirectory = "C:\\";
+            openFileDialog.Filter = "文本文件 | *.txt";
+            openFileDialog.ShowDialog();
+            string strFileName = openFileDialog.FileName;
             if (strFileName == "")
                 return;
             using (FileStream fs = new FileStream(strFileName, FileMode.Create, FileAccess.Read))
@@ -302,13 +302,13 @@ namespace WinForm
         /// </summary>
         private void button_Create_ReadWrite_Click(object sender, EventArgs e)
         {
-            OpenFileDialog openFolderDialog = new OpenFileDialog();
-            openFolderDialog.Title = "请选择要打开的文件";
-            openFolderDialog.Multiselect = true;
-            openFolderDialog.InitialDirectory = "C:\\";
-            openFolderDialog.Filter = "文本文件 | *.txt";
-            openFolderDialog.ShowDialog();
-            string strFileName = openFolderDialog.FileName;
+            OpenFileDialog openFileDialog = new OpenFileDialog();
+            openFileDialog.Title = "请选择要打开的文件";
+            openFileDialog.Multiselect = true;
+            openFileDialog.InitialDirectory = "C:\\";
+            openFileDialog.Filter = "文本文件 | *.txt";
+            openFileDialog.ShowDialog();
+            string strFileName = openFileDialog.FileName;
             if (strFileName == "")
                 return;
             using (FileStream fs = new FileStream(strFileName, FileMode.Create, FileAccess.ReadWrite))
@@ -322,13 +322,13 @@ namespace WinForm
         /// </summary>
         private void button_Create_Write_Click(object sender, EventArgs e)
         {
-            OpenFileDialog openFolderDialog = new OpenFileDialog();
-            openFolderDialog.Title = "请选择要打开的文件";
-            openFolderDialog.Multiselect = true;
-            openFolderDialog.InitialDirectory = "C:\\";
-            openFolderDialog.Filter = "文本文件 | *.txt";
-            openFolderDialog.ShowDialog();
-            string strFileName = openFolderDialog.FileName;
+            OpenFileDialog openFileDialog = new OpenFileDialog();
+            openFileDialog.Title = "请选择要打开的文件";
+            openFileDialog.Multiselect = true;
+            openFileDialog.InitialDirectory = "C:\\";
+            openFileDialog.Filter = "文本文件 | *.txt";
+            openFileDialog.ShowDialog();
+            string strFileName = openFileDialog.FileName;
             if (strFileName == "")
                 return;
             using (FileStream fs = new FileStream(strFileName, FileMode.Create, FileAccess.Write))
@@ -343,13 +343,13 @@ namespace WinForm
         /// </summary>
         private void button_Append_Read_Click(object sender, EventArgs e)
         {
-            OpenFileDialog openFolderDialog = new OpenFileDialog();
-            openFolderDialog.Title = "请选择要打开的文件";
-            openFolderDialog.Multiselect = true;
-            openFolderDialog.InitialDirectory = "C:\\";
-            openFolderDialog.Filter = "文本文件 | *.txt";
-            openFolderDialog.ShowDialog();
-            string strFileName = openFolderDialog.FileName;
+            OpenFileDialog openFileDialog = new OpenFileDialog();
+            openFileDialog.Title = "请选择要打开的文件";
+            openFileDialog.Multiselect = true;
+            openFileDialog.InitialDirectory = "C:\\";
+            openFileDialog.Filter = "文本文件 | *.txt";
+            openFileDialog.ShowDialog();
+            string strFileName = openFileDialog.FileName;
             if (strFileName == "")
                 return;
             using (FileStream fs = new FileStream(strFileName, FileMode.Append, FileAccess.Read))
@@ -364,13 +364,13 @@ namespace WinForm
         /// </summary>
         private void button_Append_ReadWrite_Click(object sender, EventArgs e)
         {
-            OpenFileDialog openFolderDialog = new OpenFileDialog();
-            openFolderDialog.Title = "请选择要打开的文件";
-            openFolderDialog.Multiselect = true;
-            openFolderDialog.InitialDirectory = "C:\\";
-            openFolderDialog.Filter = "文本文件 | *.txt";
-            openFolderDialog.ShowDialog();
-            string strFileName = openFolderDialog.FileName;
+            OpenFileDialog openFileDialog = new OpenFileDialog();
+            openFileDialog.Title = "请选择要打开的文件";
+            openFileDialog.Multiselect = true;
+            openFileDialog.InitialDirectory = "C:\\";
+            openFileDialog.Filter = "文本文件 | *.txt";
+            openFileDialog.ShowDialog();
+            string strFileName = openFileDialog.FileName;
             if (strFileName == "")
                 return;
             using (FileStream fs = new FileStream(strFileName, FileMode.Append, FileAccess.ReadWrite))
@@ -385,13 +385,13 @@ namespace WinForm
         /// </summary>
         private void button_Append_Write_Click(object sender, EventArgs e)
         {
-            OpenFileDialog openFolderDialog = new OpenFileDialog();
-            openFolderDialog.Title = "请选择要打开的文件";
-            openFolderDialog.Multiselect = true;
-            openFolderDialog.InitialDirectory = "C:\\";
-            openFolderDialog.Filter = "文本文件 | *.txt";
-            openFolderDialog.ShowDialog();
-            string strFileName = openFolderDialog.FileName;
+            OpenFileDialog openFileDialog = new OpenFileDialog();
+            openFileDialog.Title = "请选择要打开的文件";
+            openFileDialog.Multiselect = true;
+            openFileDialog.InitialDirectory = "C:\\";
+            openFileDialog.Filter = "文本文件 | *.txt";
+            openFileDialog.ShowDialog();
+            string strFileName = openFileDialog.FileName;
             if (strFileName == "")
                 return;
             using (FileStream fs = new FileStream(strFileName, FileMode.Append, FileAccess.Write))
