@@ -87,7 +87,7 @@ namespace WinForm.GridDate
 		/// </summary>
 		private static long TimeFomula( long dd, int hh, int mm, int ss )
 		{
-			return ( ( ( dd * HOUR_PER_DAY + hh ) * 60L + mm ) * 60L + ss );
+			return ( ( ( dd * HOUR_PER_DAY + hh ) * MINUTE_PER_HOUR + mm ) * SECOND_PER_MINUTE + ss );
 		}
 
 		public long Seconds { get { return m_seconds; } set { m_seconds = value; } }
@@ -128,10 +128,9 @@ namespace WinForm.GridDate
 			System.Globalization.CultureInfo culture = new System.Globalization.CultureInfo( p_culture ?? "es-ES" );
 			if( System.DateTime.TryParseExact( p_string, p_format ?? "G", culture, p_style, out dte ) )
 			{
-				long value = dte.Ticks;
 				// TimeZone is in seconds and is subtracted from the parsed time; for example, 3600
 				// stores a moment one hour earlier than the text shows.
-				m_seconds = ( value / TICK_PER_SECOND ) + DNET_OFFSET - TimeZone;
+				m_seconds = ( dte.Ticks / TICK_PER_SECOND ) + DNET_OFFSET - TimeZone;
 			}
 			else
 				m_seconds = 0;
@@ -141,8 +140,7 @@ namespace WinForm.GridDate
 		{	// convert to a datetime
 			// Converts to ticks as Standard does and formats the result with the current culture's
 			// default pattern.
-			System.DateTime dte = new System.DateTime( ( m_seconds - DNET_OFFSET ) * TICK_PER_SECOND );
-			return dte.ToString();
+			return new System.DateTime( ( m_seconds - DNET_OFFSET ) * TICK_PER_SECOND ).ToString();
 		}
 		public string ToString( string p_format, string p_culture )
 		{	// convert to a datetime
@@ -356,32 +354,32 @@ namespace WinForm.GridDate
 					else if( nn == (char)0x0a )
 					{	// value of zero
 						++cnt;
-						target.Append( (char)'0' );
+						target.Append( '0' );
 					}
 					else if( nn == (char)0x0b )
 					{	// '*' (asterisk) is valid on any line
 						++cnt;
-						target.Append( (char)'*' );
+						target.Append( '*' );
 					}
 					else if( nn == (char)0x0c )
 					{	// '#' (pound) is valid on any line
 						++cnt;
-						target.Append( (char)'#' );
+						target.Append( '#' );
 					}
 					else if( nn == (char)0x0d )
 					{	// '+' is a valid dialing character at the beginning of the number
 						++cnt;
-						target.Append( (char)'+' );
+						target.Append( '+' );
 					}
 					else if( nn == (char)0x0e )
 					{	// '-' is a valid dialing character anywhere within the number
 						++cnt;
-						target.Append( (char)'-' );
+						target.Append( '-' );
 					}
 					else if( nn == (char)0x0f )
 					{	// '?' is valid on any line
 						++cnt;
-						target.Append( (char)'?' );
+						target.Append( '?' );
 					}
 				}
 				// l_digit is decoded whenever it is non-zero, even if the loop over h_digit
@@ -401,32 +399,32 @@ namespace WinForm.GridDate
 						else if( nn == (char)0x0a )
 						{	// value of zero
 							++cnt;
-							target.Append( (char)'0' );
+							target.Append( '0' );
 						}
 						else if( nn == (char)0x0b )
 						{	// '*' (asterisk) is valid on any line
 							++cnt;
-							target.Append( (char)'*' );
+							target.Append( '*' );
 						}
 						else if( nn == (char)0x0c )
 						{	// '#' (pound) is valid on any line
 							++cnt;
-							target.Append( (char)'#' );
+							target.Append( '#' );
 						}
 						else if( nn == (char)0x0d )
 						{	// '+' is a valid dialing character at the beginning of the number
 							++cnt;
-							target.Append( (char)'+' );
+							target.Append( '+' );
 						}
 						else if( nn == (char)0x0e )
 						{	// '-' is a valid dialing character anywhere within the number
 							++cnt;
-							target.Append( (char)'-' );
+							target.Append( '-' );
 						}
 						else if( nn == (char)0x0f )
 						{	// '?' is valid on any line
 							++cnt;
-							target.Append( (char)'?' );
+							target.Append( '?' );
 						}
 					}
 				}
@@ -753,10 +751,9 @@ namespace WinForm.GridDate
 			// gives 0.
 			if ( System.TimeSpan.TryParseExact( value, "c", null, out dte ) )
 			{
-				long value1 = dte.Ticks;
 				// Integer division drops fractional seconds, truncating toward zero for negative
 				// spans as well.
-				m_seconds = ( value1 / TICK_PER_SECOND );
+				m_seconds = ( dte.Ticks / TICK_PER_SECOND );
 			}
 			else
 				m_seconds = 0;
@@ -765,14 +762,13 @@ namespace WinForm.GridDate
 		public override string ToString()
 		{
 			// Converts back to ticks and prints in System.TimeSpan's default [-][d.]hh:mm:ss form.
-			System.TimeSpan time = new System.TimeSpan( m_seconds * TICK_PER_SECOND );
-			return time.ToString();
+			return new System.TimeSpan( m_seconds * TICK_PER_SECOND ).ToString();
 		}
 		/// <summary>
 		/// Each part uses truncating division and remainder, so a negative span gives negative
 		/// parts. For example, 93784 seconds gives 1 day, 2 hours, 3 minutes and 4 seconds.
 		/// </summary>
-		public long Days { get { return ( m_seconds / 86400 ); } }
+		public long Days { get { return ( m_seconds / TIME_PER_DAY ); } }
 		public long Hours { get { return ( ( m_seconds / 3600 ) % 24 ); } }
 		public long Minutes { get { return ( ( m_seconds / 60 ) % 60 ); } }
 		public long Seconds { get { return ( m_seconds % 60 ); } }

@@ -220,7 +220,7 @@ namespace WinForm {
 
         public string Search {
             get {
-                return (string) m_TextSearch.Text;
+                return m_TextSearch.Text;
             }
 
             set {

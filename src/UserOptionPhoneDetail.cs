@@ -338,7 +338,7 @@ namespace WinForm
         {
             if (0 <= i && i < 3)
             {
-                return (int)(m_PhoneFLAG[i]);
+                return m_PhoneFLAG[i];
             }
             return 0;
         }
@@ -361,7 +361,7 @@ namespace WinForm
         {
             if (0 <= i && i < 3)
             {
-                return (int)(m_PhoneSORT[i]);
+                return m_PhoneSORT[i];
             }
             return 1;
         }

@@ -62,8 +62,7 @@ namespace WinForm
         {
             // Case-insensitive prefix match on item text; no match gives -1, which clears the
             // selection.
-            int index = m_OptionDisplay.FindString(p_message);
-            m_OptionDisplay.SelectedIndex = index;
+            m_OptionDisplay.SelectedIndex = m_OptionDisplay.FindString(p_message);
         }
 
         protected override void Dispose(bool disposing)
