@@ -1,8 +1,8 @@
 /*
  * Holds eight numbered rows of text boxes (0 to 7), each with operator, location, promotion and
  * replacement boxes, and gives callers index-based get and set methods that switch on the row
- * number to pick the box. Language and Condition are plain stored values that this code never
- * reads itself. Button clicks are passed on unchanged to three public events. A shared key-press
+ * number to pick the box. Language and Condition are stored values that OnLoaded applies when
+ * the panel loads. Button clicks are passed on unchanged to three public events. A shared key-press
  * handler drops any typed character that is neither a digit nor a control key.
  */
 using System;
@@ -11,8 +11,8 @@ using System.Windows.Forms;
 namespace WinForm {
     public partial class UserAddTrunk : UserControl {
         /// <summary>
-        /// Stored in m_Language and returned unchanged; nothing in this class acts on it, so
-        /// callers decide what it means.
+        /// Stored in m_Language and returned unchanged; OnLoaded reads it, and 0 gives the Thai
+        /// captions.
         /// </summary>
         public int Language {
             set {

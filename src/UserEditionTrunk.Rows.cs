@@ -4,8 +4,8 @@
  * TextBox fields. Each method maps an index from 0 to 7 onto the matching numbered field through a
  * switch; any other index writes nothing and reads back an empty string. The button click handlers
  * forward to three public events, and a shared KeyPress handler limits typed input to digits and
- * control keys. Language and Condition are plain stored values that the host sets and reads;
- * nothing here acts on them.
+ * control keys. Language and Condition are stored values that the host sets and reads; OnLoaded
+ * applies them when the panel loads.
  */
 using System;
 using System.Windows.Forms;
@@ -370,8 +370,8 @@ namespace WinForm
 
 
         /// <summary>
-        /// Stores and returns the value unchanged, with no range check and no effect on the
-        /// displayed text.
+        /// Stores and returns the value unchanged, with no range check; OnLoaded reads it, and 0
+        /// gives the Thai captions.
         /// </summary>
         public int Language
         {
@@ -379,7 +379,8 @@ namespace WinForm
             set { m_Language = value; }
         }
         /// <summary>
-        /// A 64-bit value kept for the host. Setting it does not change any field on the panel.
+        /// A 64-bit value kept for the host. Setting it changes nothing at once; OnLoaded shows it on
+        /// the mode buttons.
         /// </summary>
         public long Condition
         {
