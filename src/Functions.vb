@@ -513,7 +513,7 @@ Public Module Functions
                 Return AddSpaces(a1.LastIndexOf(a2))
                 'argomento stringa che restituisce un integer
             Case "length"
-                Return AddSpaces(CInt(a1.Length).ToString)
+                Return AddSpaces(a1.Length.ToString)
                 'a2 integer e a3 string o nullo
             Case "padleft"
                 ' a3 is empty when the optional pad argument is absent. Otherwise its string
@@ -690,13 +690,13 @@ Public Module Functions
                 Dim b As Double = CDbl(m.Groups(3).Value)
                 Return AddSpaces(Math.Atan2(a, b).ToString())
             Case "divrem"
-                ' Returns the remainder c, not the quotient r. For example, divrem(17,5) gives 2.
+                ' Returns the remainder, not the quotient. For example, divrem(17,5) gives 2.
                 ' A zero divisor throws DivideByZeroException.
                 Dim a As Long = CLng(m.Groups(2).Value)
                 Dim b As Long = CLng(m.Groups(3).Value)
-                Dim c As Long
-                Dim r As Long = Math.DivRem(a, b, c)
-                Return AddSpaces(c.ToString())
+                Dim remainder As Long
+                Math.DivRem(a, b, remainder)
+                Return AddSpaces(remainder.ToString())
         End Select
         Return Nothing
     End Function

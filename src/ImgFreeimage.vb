@@ -25,19 +25,19 @@ Namespace WinForm
             Dim fileinfo As New IO.FileInfo(filename)
 
             'verifica estensione supportata
-            Dim ext As Boolean = False
+            Dim supported As Boolean = False
             Dim aExt As String() = GetLoadExtensions()
 
             For i As Integer = 0 To aExt.Length - 1
                 ' The match ignores case, and the list entries carry no dot. A file with no
                 ' extension never matches and is rejected.
                 If fileinfo.Extension.ToLower = "." & aExt(i).ToLower Then
-                    ext = True
+                    supported = True
                     Exit For
                 End If
             Next
 
-            If Not ext Then
+            If Not supported Then
                 Throw New Exception(My.Resources.Messages.NotSuppExt.Replace("{0}", fileinfo.Extension))
             End If
 

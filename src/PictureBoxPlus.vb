@@ -186,15 +186,14 @@ Public Class PictureBoxPlus
             Return Me.mZoomFactor
         End Get
         Set(ByVal Value As Double)
-            ' oldValue means "changed". ZoomChanged fires only when the value really differs, and
-            ' nothing is redrawn here. Callers must keep the value above zero, because DrawImage
+            ' ZoomChanged fires only when the value really differs, and nothing is redrawn here. Callers must keep the value above zero, because DrawImage
             ' and the thumbnail code divide by it.
-            Dim oldValue As Boolean = False
+            Dim changed As Boolean = False
             If Me.mZoomFactor <> Value Then
-                oldValue = True
+                changed = True
             End If
             Me.mZoomFactor = Value
-            If oldValue Then
+            If changed Then
                 RaiseEvent ZoomChanged(Me, New System.EventArgs)
             End If
         End Set
@@ -337,8 +336,8 @@ Public Class PictureBoxPlus
                         Dim rec As Rectangle = New Rectangle( _
                             CType(mImageSize.Width * mZoomFactor, Integer), _
                             0, _
-                            CType(Me.Width, Integer), _
-                            CType(Me.Height, Integer))
+                            Me.Width, _
+                            Me.Height)
                         mBufferedGraphicsImage.Graphics.FillRectangle(br, rec)
                     End Using
                 End If
@@ -349,8 +348,8 @@ Public Class PictureBoxPlus
                         Dim rec As Rectangle = New Rectangle( _
                             0, _
                             CType(mImageSize.Height * mZoomFactor, Integer), _
-                            CType(Me.Width, Integer), _
-                            CType(Me.Height, Integer))
+                            Me.Width, _
+                            Me.Height)
                         mBufferedGraphicsImage.Graphics.FillRectangle(br, rec)
                     End Using
                 End If
@@ -456,12 +455,12 @@ Public Class PictureBoxPlus
             End If
 
             ' Right and bottom are passed as x + width and y + height.
-            Dim img As FIBITMAP = FreeImage.Copy(mImage, x, y, x + width, y + height)
-            Dim bm As New ImgFreeimage(img)
-            FreeImage.Unload(img)
-            img = New FIBITMAP
+            Dim fi As FIBITMAP = FreeImage.Copy(mImage, x, y, x + width, y + height)
+            Dim img As New ImgFreeimage(fi)
+            FreeImage.Unload(fi)
+            fi = New FIBITMAP
             GC.Collect()
-            Return bm
+            Return img
 
         End If
 
@@ -673,9 +672,9 @@ Public Class PictureBoxPlus
     End Sub
     Private Sub frmPictureBoxPlusLens_ResizeEnd(ByVal sender As Object, ByVal e As EventArgs) Handles frmPictureBoxPlusLens.ResizeEnd
         With CType(sender, Control)
-            ' Forces the window height to its width plus 22 for the caption, so the lens box stays
-            ' about square.
-            .Size = New Size(.Size.Width, .Size.Width + 22)
+            ' Forces the window height to its width plus the caption, so the lens box stays about
+            ' square.
+            .Size = New Size(.Size.Width, .Size.Width + cLensCaptionHeight)
             ' ResizeEnd also fires after a plain move. The buffer is rebuilt only if the lens box
             ' size really changed since ResizeBegin.
             If mLensSize.Width = Me.frmPictureBoxPlusLens.picLens.Size.Width And mLensSize.Height = Me.frmPictureBoxPlusLens.picLens.Size.Height Then
@@ -727,7 +726,7 @@ Public Class PictureBoxPlus
     Private Sub DrawLens()
 
         mBufferedGraphicsLens.Graphics.Clear(Color.White)
-        Dim iX As Integer, iY As Integer, i As Integer
+        Dim armLength As Integer, centerX As Integer, i As Integer
 
         If IsEcwImage() Then
 
@@ -780,14 +779,13 @@ Public Class PictureBoxPlus
         ' disegno antimirino
         '
 
-        iX = cSizeIconFinderLens \ 2
-        ' iY is the horizontal centre and iY2 the vertical centre; each arm is 7 px. Example: a
-        ' 200 px wide box gives a horizontal line from 93 to 107.
-        iY = CType((Me.frmPictureBoxPlusLens.picLens.Width / 2), Integer)
-        Dim iY2 As Integer = CType((Me.frmPictureBoxPlusLens.picLens.Height / 2), Integer)
+        armLength = cSizeIconFinderLens \ 2
+        ' Each arm is 7 px. Example: a 200 px wide box gives a horizontal line from 93 to 107.
+        centerX = CType((Me.frmPictureBoxPlusLens.picLens.Width / 2), Integer)
+        Dim centerY As Integer = CType((Me.frmPictureBoxPlusLens.picLens.Height / 2), Integer)
 
-        mBufferedGraphicsLens.Graphics.DrawLine(penLens, New Point(iY - iX, iY2), New Point(iY + iX, iY2))
-        mBufferedGraphicsLens.Graphics.DrawLine(penLens, New Point(iY, iY2 - iX), New Point(iY, iY2 + iX))
+        mBufferedGraphicsLens.Graphics.DrawLine(penLens, New Point(centerX - armLength, centerY), New Point(centerX + armLength, centerY))
+        mBufferedGraphicsLens.Graphics.DrawLine(penLens, New Point(centerX, centerY - armLength), New Point(centerX, centerY + armLength))
 
         Me.frmPictureBoxPlusLens.picLens.Invalidate()
 

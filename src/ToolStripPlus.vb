@@ -17,7 +17,7 @@ End Enum
 Partial Public Class ToolStripPlus
     Inherits ToolStrip
     Private toolStripSetting As New ToolStripSettings
-    Private lSeparatorName As String = "ToolStripSeparator"
+    Private Const cSeparatorName As String = "ToolStripSeparator"
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New(ByVal container As System.ComponentModel.IContainer)
@@ -60,7 +60,7 @@ Partial Public Class ToolStripPlus
     Public Function GetToolStripItemByName(ByVal name As String) As ToolStripItem
         For Each lObj As ToolStripItem In Items
             If lObj.Name IsNot Nothing Then
-                If lObj.Name.ToString = name Then
+                If lObj.Name = name Then
                     Return lObj
                 End If
             End If
@@ -102,11 +102,11 @@ Partial Public Class ToolStripPlus
             If Not IsNothing(toolStripSetting.ToolStripItemSettings) Then
                 For lCont As Integer = 0 To toolStripSetting.ToolStripItemSettings.Count - 1
                     If toolStripSetting.ToolStripItemSettings(lCont).ToolStripItemVisible Then
-                        If toolStripSetting.ToolStripItemSettings(lCont).ToolStripItemName = lSeparatorName Then
+                        If toolStripSetting.ToolStripItemSettings(lCont).ToolStripItemName = cSeparatorName Then
                             Dim lSep As New ToolStripSeparator
-                            ' Only the plain lSeparatorName is ever saved, so this suffix is never
+                            ' Only the plain cSeparatorName is ever saved, so this suffix is never
                             ' read back.
-                            lSep.Name = lSeparatorName & New Random().Next.ToString
+                            lSep.Name = cSeparatorName & New Random().Next.ToString
                             Items.Add(lSep)
                         Else
                             For Each lObj As ToolStripItem In lListOfToolStripItems
@@ -133,12 +133,12 @@ Partial Public Class ToolStripPlus
     Public Sub SaveLayout(Optional ByVal key As String = "")
         Dim lFileName As String = Application.LocalUserAppDataPath & "\" & Me.Name & IIf(key = "", "", "_" & key).ToString & ".xml"
         toolStripSetting.Clear()
-        ' Separators are saved under the fixed lSeparatorName, so their own names are not kept.
+        ' Separators are saved under the fixed cSeparatorName, so their own names are not kept.
         For Each lObj As ToolStripItem In Items
             If TypeOf lObj Is ToolStripSeparator Then
                 ' Items pushed onto the overflow menu are still part of the user's layout, so they
                 ' count as shown.
-                toolStripSetting.Add(lSeparatorName, lObj.Visible Or lObj.IsOnOverflow)
+                toolStripSetting.Add(cSeparatorName, lObj.Visible Or lObj.IsOnOverflow)
             Else
                 toolStripSetting.Add(lObj.Name, lObj.Visible Or lObj.IsOnOverflow)
             End If
@@ -155,7 +155,7 @@ Partial Public Class ToolStripPlus
             If lItem.Visible Or lItem.IsOnOverflow Then
                 If TypeOf lItem Is ToolStripSeparator Then
                     Dim ListElement As New ListViewItem
-                    ListElement.Name = lSeparatorName
+                    ListElement.Name = cSeparatorName
                     lfrmToolBarEdit.lstCurrentItems.Items.Add(ListElement)
                 Else
                     Dim ListElement As New ListViewItem
@@ -222,9 +222,9 @@ Partial Public Class ToolStripPlus
             ' The order of lstCurrentItems becomes the toolbar order. Buttons missing from it stay
             ' hidden.
             For Each lElemLst As ListViewItem In lfrmToolBarEdit.lstCurrentItems.Items
-                If lElemLst.Name = lSeparatorName Then
+                If lElemLst.Name = cSeparatorName Then
                     Dim lSep As New ToolStripSeparator
-                    lSep.Name = lSeparatorName & New Random().Next.ToString
+                    lSep.Name = cSeparatorName & New Random().Next.ToString
                     Items.Add(lSep)
                 Else
                     For Each lObj As ToolStripItem In lListOfToolStripItems
