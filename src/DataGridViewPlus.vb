@@ -382,7 +382,7 @@ Public Class DataGridViewPlus
             Dim ch As Integer = 0
             Dim i As Integer = 0
             While i <= Me.Rows.Count - 1
-                Dim row = DirectCast(Me.Rows(i), DataGridViewRow)
+                Dim row As DataGridViewRow = Me.Rows(i)
                 If row.IsNewRow OrElse (Not mAllRows AndAlso Not row.Selected) Then
                     i += 1
                     Continue While
@@ -400,7 +400,7 @@ Public Class DataGridViewPlus
         End If
 
         While mRowPos <= Me.Rows.Count - 1
-            Dim row = DirectCast(Me.Rows(mRowPos), DataGridViewRow)
+            Dim row As DataGridViewRow = Me.Rows(mRowPos)
             If row.IsNewRow OrElse (Not mAllRows AndAlso Not row.Selected) Then
                 mRowPos += 1
                 Continue While

@@ -54,8 +54,7 @@ Namespace WinForm
         Public Function GetSaveExtensions() As String()
             ' A fixed list kept separate from the load list, with entries written without a
             ' leading dot.
-            Dim aExt As String() = New String(6) {"tif", "jpg", "png", "gif", "bmp", "wmf", "emf"}
-            Return aExt
+            Return New String(6) {"tif", "jpg", "png", "gif", "bmp", "wmf", "emf"}
         End Function
 
 #End Region
