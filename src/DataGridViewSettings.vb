@@ -88,15 +88,13 @@ Public Class DataGridViewSettings
 
     Friend Function LoadDataGridViewSettings(ByVal settingsFile As String) As Boolean
         Dim blnExisting As Boolean
-        Dim s As FileStream = Nothing
         Dim x As XmlSerializer = Nothing
         x = New XmlSerializer(GetType(DataGridViewSettings))
         Dim fi As New  _
             IO.FileInfo(settingsFile)
         blnExisting = False
-        Try
-            If fi.Exists Then
-                s = fi.OpenRead
+        If fi.Exists Then
+            Using s As FileStream = fi.OpenRead
                 ' Use the Deserialize method to read the stream and construct
                 ' the object.
                 Dim lReadSetting As DataGridViewSettings = _
@@ -106,10 +104,8 @@ Public Class DataGridViewSettings
                 mSortedColumn = lReadSetting.mSortedColumn
                 mSortOrder = lReadSetting.mSortOrder
                 blnExisting = True
-            End If
-        Finally
-            If Not s Is Nothing Then s.Close()
-        End Try
+            End Using
+        End If
         Return blnExisting
     End Function
 

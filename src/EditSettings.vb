@@ -31,14 +31,12 @@ Public Class EditSettings
 
     Friend Function LoadEditSettings(ByVal settingsFile As String) As Boolean
         Dim blnExisting As Boolean
-        Dim s As FileStream = Nothing
         Dim x As XmlSerializer = Nothing
         x = New XmlSerializer(GetType(EditSettings))
         Dim fi As New IO.FileInfo(settingsFile)
         blnExisting = False
-        Try
-            If fi.Exists Then
-                s = fi.OpenRead
+        If fi.Exists Then
+            Using s As FileStream = fi.OpenRead
                 Dim lReadSetting As EditSettings = _
                     CType(x.Deserialize(s), EditSettings)
                 ' The values are copied from the deserialized instance into this one.
@@ -50,10 +48,8 @@ Public Class EditSettings
                 FontStrikeout = lReadSetting.FontStrikeout
                 FontColor = lReadSetting.FontColor
                 blnExisting = True
-            End If
-        Finally
-            If Not s Is Nothing Then s.Close()
-        End Try
+            End Using
+        End If
         Return blnExisting
     End Function
 

@@ -71,15 +71,13 @@ Public Class ToolStripSettings
 
     Friend Function LoadToolStripSettings(ByVal settingsFile As String) As Boolean
         Dim blnExisting As Boolean
-        Dim s As FileStream = Nothing
         Dim x As XmlSerializer = Nothing
         x = New XmlSerializer(GetType(ToolStripSettings))
         Dim fi As New  _
             IO.FileInfo(settingsFile)
         blnExisting = False
-        Try
-            If fi.Exists Then
-                s = fi.OpenRead
+        If fi.Exists Then
+            Using s As FileStream = fi.OpenRead
                 ' Use the Deserialize method to read the stream and construct
                 ' the object.
                 Dim lReadSetting As ToolStripSettings = _
@@ -94,10 +92,8 @@ Public Class ToolStripSettings
                     Next
                 End If
                 blnExisting = True
-            End If
-        Finally
-            If Not s Is Nothing Then s.Close()
-        End Try
+            End Using
+        End If
         Return blnExisting
     End Function
 
