@@ -885,7 +885,7 @@ Public Class DataGridViewPlus
         ' While coloring is on, every formatted data cell gets its Style.BackColor overwritten.
         ' Cells that are not read-only are reset to DefaultCellStyle.BackColor, which replaces any
         ' per-cell color set elsewhere.
-        If Me.BindingContext(Me.DataSource, Me.DataMember).Count > 0 And (e.RowIndex >= 0 And e.ColumnIndex >= 0) And e.RowIndex <= Me.Rows.Count - 1 And e.ColumnIndex <= Me.Columns.Count - 1 AndAlso mColumnReadOnlyColored Then
+        If (Me.DataSource Is Nothing OrElse Me.BindingContext(Me.DataSource, Me.DataMember).Count > 0) And (e.RowIndex >= 0 And e.ColumnIndex >= 0) And e.RowIndex <= Me.Rows.Count - 1 And e.ColumnIndex <= Me.Columns.Count - 1 AndAlso mColumnReadOnlyColored Then
             If Me.ReadOnly Or Me.Rows(e.RowIndex).ReadOnly Or Me.Rows(e.RowIndex).Cells(e.ColumnIndex).ReadOnly Then
                 Me.Rows(e.RowIndex).Cells(e.ColumnIndex).Style.BackColor = mColumnReadOnlyColor
             Else

@@ -77,6 +77,16 @@ Public Class DataGridViewPlusTests
     End Sub
 
     <Fact>
+    Public Sub FormatsTheCellsOfAnUnboundGrid()
+        Using form As New Form(), grid As New DataGridViewPlus()
+            form.Controls.Add(grid)
+            grid.Columns.Add("Name", "Nome")
+            grid.Rows.Add("pera")
+            Assert.Equal("pera", grid.Rows(0).Cells(0).FormattedValue)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AsksBeforeDeletingRows()
         mGrid.SelectionMode = DataGridViewSelectionMode.FullRowSelect
         mGrid.Rows(0).Selected = True
