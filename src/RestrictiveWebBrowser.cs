@@ -19,10 +19,9 @@ namespace WinForm
 
         private void HookEvent()
         {
-            if (null != Document)
+            // Only an HTML document takes the key hook.
+            if (null != Document && Document.DomDocument is DispHTMLDocument)
             {
-                // Assumes an HTML document; a non-HTML DomDocument yields null here and the
-                // assignment below throws.
                 var ihtmlDocument = Document.DomDocument as DispHTMLDocument;
 
                 // Reassigned after each completed load because a new page gets a new document
