@@ -121,6 +121,10 @@ Public Module Functions
         Dim pis = ps + pi + ps
         Dim pds = ps + pd + ps
         Dim pns = ps + pn + ps
+        ' Like pds, for the arguments of a list: a decimal separator right beside another one is the
+        ' list's comma, so with the default "," max(3,9,4) has three arguments and a padded result
+        ' such as " 2,5 " stays one number.
+        Dim pdls = ps + "((?:(?<!\" + separatoreDecimale + ")\-?\d+\" + separatoreDecimale + "\d+(?!\" + separatoreDecimale + "))|(?:\-?\d+))" + ps
         Dim reDoubleQualifier As New Regex(noEmbeddedQualif + "(\" + qualificatore + "\" + qualificatore + ")", RegexOptions.IgnoreCase)
         ' Removes the digit-grouping character between digits outside strings. With the defaults,
         ' 1.234,5 becomes 1234,5.
@@ -133,7 +137,7 @@ Public Module Functions
         Dim reMathNoPar As New Regex(compQualifEmbedded + bordSStart + "(rnd)" + po + ps + pc, RegexOptions.IgnoreCase)
         Dim reFunc1N As New Regex(compQualifEmbedded + bordSStart + "(exp|log|log10|round|abs|sign|ceiling|floor|sqr|sqrt|sin|cos|tan|asin|acos|atan)" + po + pds + pc, RegexOptions.IgnoreCase)
         Dim reFunc2N As New Regex(compQualifEmbedded + bordSStart + "(atan2|divrem)" + po + pds + "," + pds + pc, RegexOptions.IgnoreCase)
-        Dim reFuncnN As New Regex(compQualifEmbedded + bordSStart + "(min|max)" + po + pds + "(?:," + pds + ")+" + pc, RegexOptions.IgnoreCase)
+        Dim reFuncnN As New Regex(compQualifEmbedded + bordSStart + "(min|max)" + po + pdls + "(?:," + pdls + ")+" + pc, RegexOptions.IgnoreCase)
         Dim reOpMultiPlus As New Regex(compQualifEmbedded + "([-+/*^])" + ps + "\" + "+", RegexOptions.IgnoreCase)
         ' Two minus signs in a row outside strings become "+" later in each pass.
         Dim reOpMultiMinus As New Regex(compQualifEmbedded + "\-" + ps + "\-", RegexOptions.IgnoreCase)

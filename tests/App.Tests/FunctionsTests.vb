@@ -23,6 +23,9 @@ Public Class FunctionsTests
         Assert.Equal("14", Functions.Evaluate("2+3*4"))
         Assert.Equal("6", Functions.Evaluate("2*+3"))
         Assert.Equal("4", Functions.Evaluate("sqrt(abs(-16))"))
+        ' A comma between the arguments of a list separates them; a result's decimal comma does not.
+        Assert.Equal("9", Functions.Evaluate("max(3,9,4)"))
+        Assert.Equal("2,5", Functions.Evaluate("max(1,sqrt(6,25))"))
         Assert.Equal("'IT''S ok'", Functions.Evaluate("toupper('it''s') + ' ok'"))
         Assert.Equal("'01/01/2021'", Functions.Evaluate("dateadd('d', 1, '31/12/2020')"))
         Assert.Equal("'Thursday'", Functions.Evaluate("dayofweek('31/12/2020')"))
