@@ -45,18 +45,19 @@ namespace WinForm
         }
 
         /// <summary>
-        /// Matches each "|*.ext" pattern ending at "|" or the end of the string; patterns like
-        /// "*.*" or digits in the extension do not match, which shifts the index.
+        /// Matches a "|*.ext" pattern ending at "|" or the end of the string; patterns like "*.*"
+        /// or digits in the extension do not match.
         /// </summary>
         private static readonly Regex ExtRegex = new Regex(@"(?<=(\|\*))(\.[a-zA-Z]+?)(?=(\||$))");
         private string Extension
         {
             get
             {
-                var mc = ExtRegex.Matches(Filter);
-                int iIndex = SaveFileDlg.FilterIndex - 1; // filter index one based
-                // FilterIndex is one-based; an index beyond the matches falls back to DefaultExt.
-                return iIndex >= mc.Count || !mc[iIndex].Success ? SaveFileDlg.DefaultExt : mc[iIndex].Groups[0].Value;
+                var patterns = Filter.Split('|');
+                int iIndex = SaveFileDlg.FilterIndex * 2 - 1; // the pattern of the one-based FilterIndex entry
+                // An entry with no single extension, or an index beyond the entries, falls back to DefaultExt.
+                var m = iIndex < patterns.Length ? ExtRegex.Match("|" + patterns[iIndex]) : Match.Empty;
+                return m.Success ? m.Value : SaveFileDlg.DefaultExt;
             }
         }
 

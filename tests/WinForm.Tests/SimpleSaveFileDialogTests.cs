@@ -14,6 +14,12 @@ namespace WinForm.Tests {
       Assert.Equal("report.txt.csv", dialog.FileName);
       dialog.FilterIndex = 1;
       Assert.Equal("report.txt", dialog.FileName);
+      // An entry with no single extension adds none, and the entries after it keep their own.
+      dialog.Filter = "All files|*.*|Text|*.txt";
+      dialog.FileName = "report";
+      Assert.Equal("report", dialog.FileName);
+      dialog.FilterIndex = 2;
+      Assert.Equal("report.txt", dialog.FileName);
     }
 
     [Fact]
