@@ -649,7 +649,7 @@ namespace WinForm.GridDate
 		{
 			if( number.h_digit > access )
 				return true;
-			else if( ( number.h_digit == access ) && ( number.l_digit == 0 ) )
+			else if( number.h_digit == access )
 				return true;;
 			return false;
 		}
