@@ -274,10 +274,10 @@ namespace WinForm
                     if (CDN_FILEOK != ofNotify.Code) break;
 
                     if (m_bReadOnly)
-                        m_bCheckBoxReadOnly = SendMessage(m_ReadonlyHandle, BM_GETSTATE, 0, 0) == BST_CHECKED;
+                        m_bCheckBoxReadOnly = (SendMessage(m_ReadonlyHandle, BM_GETSTATE, 0, 0) & BST_CHECKED) == BST_CHECKED;
 
                     if (m_bEncrypt)
-                        m_bCheckBoxEncrypt = SendMessage(m_PasswdHandle, BM_GETSTATE, 0, 0) == BST_CHECKED;
+                        m_bCheckBoxEncrypt = (SendMessage(m_PasswdHandle, BM_GETSTATE, 0, 0) & BST_CHECKED) == BST_CHECKED;
 
                     break;
                 case WM_DESTROY:
