@@ -832,11 +832,14 @@ Public Class PictureBoxPlus
         mThumbnailSize = Me.frmPictureBoxPlusThumbnail.picThumbnail.Size
     End Sub
     Private Sub frmPictureBoxPlusThumbnail_ResizeEnd(ByVal sender As Object, ByVal e As EventArgs) Handles frmPictureBoxPlusThumbnail.ResizeEnd
-        Me.frmPictureBoxPlusThumbnail.Size = New Size( _
-            Me.frmPictureBoxPlusThumbnail.Size.Width, _
-            CType(CType(Me.ImageSize.Height * Me.frmPictureBoxPlusThumbnail.Size.Width, Double) / CType(Me.ImageSize.Width, Double), Integer) + _
-            cThumbCaptionHeight _
-            )
+        ' As on load, with no image the window keeps its size.
+        If Me.ImageSize.Width > 0 Then
+            Me.frmPictureBoxPlusThumbnail.Size = New Size( _
+                Me.frmPictureBoxPlusThumbnail.Size.Width, _
+                CType(CType(Me.ImageSize.Height * Me.frmPictureBoxPlusThumbnail.Size.Width, Double) / CType(Me.ImageSize.Width, Double), Integer) + _
+                cThumbCaptionHeight _
+                )
+        End If
         ' As with the lens, the buffer and cached thumbnail are rebuilt only if the box size
         ' changed.
         If mThumbnailSize.Width = Me.frmPictureBoxPlusThumbnail.picThumbnail.Size.Width And mThumbnailSize.Height = Me.frmPictureBoxPlusThumbnail.picThumbnail.Size.Height Then
@@ -849,7 +852,7 @@ Public Class PictureBoxPlus
                 mImageThumbnail = New FIBITMAP
                 mImageThumbnailLoaded = False
             End If
-            If Not IsNothing(mImage) Then
+            If Not mImage.IsNull Or mEcwOpen Then
                 mBufferedGraphicsThumbnail.Graphics.Clear(Color.White)
                 mBufferedGraphicsThumbnail.Graphics.DrawString(My.Resources.Messages.CreatingThumbnail, fonPending, bruPending, 10, 10)
                 Me.frmPictureBoxPlusThumbnail.picThumbnail.Invalidate()
@@ -889,7 +892,7 @@ Public Class PictureBoxPlus
             ' The setter neither raises ScrollPositionChanged nor redraws. Here only the thumbnail
             ' is redrawn; the main view changes only when DrawImage is called.
             Me.ScrollPosition = iposizioneNew
-            Call DrawThumbnail()
+            If Not mImage.IsNull Or mEcwOpen Then Call DrawThumbnail()
             RaiseEvent ThumbnailPositionChanged(Me, New System.EventArgs)
 
             Me.Focus()

@@ -171,6 +171,10 @@ Public Class PictureBoxPlusTests
             AddHandler pb.ThumbnailHasBeenClosed, Sub(s, e) closed = True
             pb.OpenThumbnail()
             Assert.True(pb.IsOpenThumbnail())
+            ' Moving the empty thumbnail ends in ResizeEnd, and a click in it redraws it.
+            Dim box As PictureBox = OwnedBox(form, "picThumbnail")
+            GetType(Form).GetMethod("OnResizeEnd", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box.FindForm(), New Object() {EventArgs.Empty})
+            GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
             pb.CloseThumbnail()
             Assert.True(closed)
             Assert.False(pb.IsOpenThumbnail())
