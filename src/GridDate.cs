@@ -537,8 +537,9 @@ namespace WinForm.GridDate
 		{	// shift bits left for alignment
 			// Moves the whole 128-bit value left by four bits per symbol. The top symbols of
 			// l_digit carry into the bottom of h_digit; with shift 2, the first two symbols of
-			// l_digit become the last two of h_digit.
-			ulong h_digit = ( source.h_digit << ( shift << 2 ) ) | ( source.l_digit >> ( 64 - ( shift << 2 ) ) );
+			// l_digit become the last two of h_digit. With shift 0 nothing carries, as a shift by
+			// 64 bits would be taken as a shift by 0.
+			ulong h_digit = ( source.h_digit << ( shift << 2 ) ) | ( ( shift == 0 ) ? 0 : ( source.l_digit >> ( 64 - ( shift << 2 ) ) ) );
 			ulong l_digit = ( source.l_digit << ( shift << 2 ) );
 			return new DialNumber( h_digit, l_digit );
 		}
