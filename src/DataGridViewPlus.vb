@@ -825,7 +825,7 @@ Public Class DataGridViewPlus
             Columns(CurrentCell.ColumnIndex).CellType.Name = "DataGridViewTextBoxCell" Then
             Dim frmEdit As New frmEdit
             frmEdit.mFormText = Columns(CurrentCell.ColumnIndex).HeaderText
-            frmEdit.mTextValue = CurrentCell.Value.ToString
+            frmEdit.mTextValue = Convert.ToString(CurrentCell.Value)
             ' This cast needs the column to be a DataGridViewTextBoxColumn.
             frmEdit.mTextMaxInputLength = CType(Columns(CurrentCell.ColumnIndex), DataGridViewTextBoxColumn).MaxInputLength
             frmEdit.mReadOnly = (Me.ReadOnly Or CurrentCell.ReadOnly)

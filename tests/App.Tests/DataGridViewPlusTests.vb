@@ -241,7 +241,15 @@ Public Class DataGridViewPlusTests
                                  f.txtTesto.Text = "mela verde"
                                  f.mnuSalva.PerformClick()
                              End Sub)
+        Dim empty As String = Nothing
         Try
+            Raise("OnKeyDown", New KeyEventArgs(Keys.Shift Or Keys.F2))
+            ' A cell with no value, such as the new row's, opens the editor empty.
+            mGrid.CurrentCell = mGrid.Rows(mGrid.NewRowIndex).Cells("Name")
+            OnDialog(Of frmEdit)(Sub(f)
+                                     empty = f.txtTesto.Text
+                                     f.mnuSalva.PerformClick()
+                                 End Sub)
             Raise("OnKeyDown", New KeyEventArgs(Keys.Shift Or Keys.F2))
         Finally
             ' The editor keeps its font and place in these files on closing.
@@ -249,7 +257,8 @@ Public Class DataGridViewPlusTests
             File.Delete(Application.LocalUserAppDataPath & "\frmEdit_Layout.xml")
         End Try
         Assert.Equal("Nome: mela", shown)
-        Assert.Equal("mela verde", mGrid.CurrentCell.Value)
+        Assert.Equal("mela verde", mGrid.Rows(1).Cells("Name").Value)
+        Assert.Equal("", empty)
     End Sub
 
 End Class
