@@ -477,14 +477,19 @@ Public Module Functions
                                             "a", "b", "c", "d", "e", "f", "g", "h", "i", "j", "k", "l", "m", _
                                             "n", "o", "p", "q", "r", "s", "t", "u", "v", "w", "x", "y", "z"}
                     ' Every character of the formatted result that is not a letter or digit is
-                    ' replaced by the mask character at the same index. Separators therefore come
-                    ' from the mask as typed instead of from the culture. The mask must reach
-                    ' every such index, or charMask(i) throws.
+                    ' replaced, in order, by the next mask character that is not one either.
+                    ' Separators therefore come from the mask as typed instead of from the
+                    ' culture, whatever the length of the names and numbers; those of a standard
+                    ' format such as "d", which the mask lacks, stay as the culture gives them.
                     Dim charResult As Char() = result.ToCharArray
                     Dim charMask As Char() = a1.ToCharArray
+                    Dim j As Integer = 0
                     For i = 0 To charResult.Length - 1
-                        If Array.IndexOf(map, CStr(charResult(i)).ToLower) = -1 Then
-                            charResult(i) = charMask(i)
+                        If Not Char.IsLetterOrDigit(charResult(i)) Then
+                            Do While j < charMask.Length AndAlso Array.IndexOf(map, CStr(charMask(j)).ToLower) <> -1
+                                j += 1
+                            Loop
+                            If j < charMask.Length Then charResult(i) = charMask(j) : j += 1
                         End If
                     Next
                     result = New String(charResult)

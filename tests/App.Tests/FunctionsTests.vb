@@ -29,6 +29,9 @@ Public Class FunctionsTests
         Assert.Equal("'IT''S ok'", Functions.Evaluate("toupper('it''s') + ' ok'"))
         Assert.Equal("'01/01/2021'", Functions.Evaluate("dateadd('d', 1, '31/12/2020')"))
         Assert.Equal("'Thursday'", Functions.Evaluate("dayofweek('31/12/2020')"))
+        ' A month name or a standard format is longer than its mask.
+        Assert.Equal("'" & Format(Now, "MMMM-yyyy") & "'", Functions.Evaluate("getdatetime('MMMM-yyyy')"))
+        Assert.Equal("'" & Format(Now, "d") & "'", Functions.Evaluate("getdatetime('d')"))
         Assert.Equal("abc", Functions.RemoveQualifier("#abc#", "#"))
         Assert.Equal("'abc'", Functions.RemoveQualifier("'abc'", "#"))
         Assert.ThrowsAny(Of Exception)(Function() Functions.Evaluate("2+"))
