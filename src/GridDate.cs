@@ -551,7 +551,8 @@ namespace WinForm.GridDate
 		/// </summary>
 		public static DialNumber operator >>( DialNumber source, int shift )
 		{	// shift bits right for alignment
-			long h_digit = ( shift >= 16 ) ? ( (long)source.h_digit ) : ( (long)source.h_digit & ( unchecked( (long)0xffffffffffffffff ) << Math.Max( 0, ( 64 - ( shift << 2 ) ) ) ) );
+			// As in <<, shift 0 is apart, because a shift by 64 bits would be taken as one by 0.
+			long h_digit = ( shift >= 16 ) ? ( (long)source.h_digit ) : ( shift == 0 ) ? 0 : ( (long)source.h_digit & ( unchecked( (long)0xffffffffffffffff ) << Math.Max( 0, ( 64 - ( shift << 2 ) ) ) ) );
 			// l_digit is cleared entirely unless shift is above 16, and then it keeps its first
 			// shift-16 symbols.
 			ulong l_digit = (ulong)( ( shift <= 16 ) ? ( 0 ) : ( (long)source.l_digit & ( unchecked( (long)0xffffffffffffffff ) << Math.Max( 0, ( 64 - ( ( shift - 16 ) << 2 ) ) ) ) ) );

@@ -60,6 +60,7 @@ namespace WinForm.Tests {
       tail.set("555*#");
       Assert.True((number << 4) == tail);
       Assert.True((new GD.DialNumber(8, 1) << 0) == new GD.DialNumber(8, 1));
+      Assert.True((number >> 0) == new GD.DialNumber());
       // A number longer than 16 symbols is greater than a ulong equal to its high part.
       Assert.True(new GD.DialNumber(5, 1) >= 5UL);
     }
